@@ -239,6 +239,8 @@ Partial Public Class Form1
 
 #Region " Dapi Buttons"
 
+    Private StartWTG As Date
+    Private EndWTG As Date
     ''' <summary>
     ''' Nothing is sent when DapiIsButtonActive(10) is false.
     ''' </summary>
@@ -264,6 +266,8 @@ Partial Public Class Form1
 
     End Sub
 
+    Private StartGoodLuck As Date
+    Private EndGoodLuck As Date
     Private Sub Button_GoodLuck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_GoodLuck.Click
 
         Button_GoodLuck.Enabled = False
@@ -284,6 +288,8 @@ Partial Public Class Form1
 
     End Sub
 
+    Private StartTYHosting As Date
+    Private EndTYHosting As Date
     Private Sub Button_TY4Hosting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_TY4Hosting.Click
 
         Button_TY4Hosting.Enabled = False

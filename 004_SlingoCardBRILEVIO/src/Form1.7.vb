@@ -3,8 +3,6 @@ Imports System.Threading
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Const WM_GETTEXT As Integer = &HD
-
     Private Sub MI_PlaySounds_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MI_PlaySounds.Click
         If MI_PlaySounds.Checked = True Then
             MI_PlaySounds.Checked = False
