@@ -719,8 +719,8 @@ Partial Public Class Form1
 
         ' Cells are numbered row by row (1-5 is the top row), so Indexline is the column and
         ' Indexrow the 0-based row.
-        For Indexline = 1 To 5
-            For Indexrow = 0 To 4
+        For Indexrow = 0 To 4
+            For Indexline = 1 To 5
                 CodeChar = Asc(Mid$(CardCode, Indexline + Indexrow * 5, 1))
                 ' Codes above 100 mark a jackpot cell and lose 100; the others lose 50.
                 If CodeChar > 100 Then
@@ -734,8 +734,8 @@ Partial Public Class Form1
                 ' 50 + 30 = 33, and Asc 103 in the same place gives 103 - 100 + 30 = 33 as a
                 ' jackpot cell.
                 CardGrid(Indexline + Indexrow * 5).Text = (CodeChar + Indexrow * 15).ToString
-            Next Indexrow
-        Next Indexline
+            Next Indexline
+        Next Indexrow
 
         ' Unmarked jackpot cells are shown DarkGray. Marking one turns it Blue, and CountSlingos
         ' counts both kinds as marked.
