@@ -3,15 +3,15 @@ Imports Microsoft.VisualBasic.DateAndTime
 Imports Microsoft.VisualBasic.ControlChars
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-    Public TB_Sounds() As TextBox
+    Public TB_Sounds(6) As TextBox
     Public JackpotCode As String
     Private d As Date
 
     Private Declare Function DapiGetText Lib "vzdapiold.dll" (ByVal Buffer As String, ByVal length As Integer, ByVal Timeout As Integer) As String
     Private Declare Function DapiESP Lib "vzdapiold.dll" (ByVal Avatar As String, ByVal txt As String, ByVal Timeout As Integer) As Boolean
-    Public Shared CardGrid() As Label
+    Public Shared CardGrid(25) As Label
     Public Shared LabelClicked As Boolean
-    Public Shared LabelSpins() As Label
+    Public Shared LabelSpins(5) As Label
     Public Shared SuperJoker As Integer
     Public Shared RoundNumber As Integer
 

@@ -4,8 +4,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Public Shared DefaultPath As String
-    Public Shared GamePics() As PictureBox
-    Public Shared DefaultPictures() As PictureBox
+    Public Shared GamePics(6) As PictureBox
+    Public Shared DefaultPictures(6) As PictureBox
 
     Private Sub MI_ChangeBigPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MI_ChangeBigPic.Click
         ' Cancel matches no case and leaves everything unchanged.

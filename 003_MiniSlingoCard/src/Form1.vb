@@ -1,10 +1,35 @@
 Imports System.Data.OleDb
 Imports System.Math
 Imports Microsoft.Win32
+Imports System.Runtime.InteropServices
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 #Region " Windows Form Designer generated code "
+
+    Public Sub New()
+        MyBase.New()
+        AddHandler Load, AddressOf Form1_Load
+        AddHandler Closed, AddressOf Form1_Closed
+        JackpotCode = ""
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
     ''' <summary>
     ''' These fields are Friend WithEvents so handlers in other parts of this partial class can
     ''' attach with Handles clauses. Renaming a field breaks those clauses at compile time.
@@ -15,6 +40,7 @@ Partial Public Class Form1
     Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents RichTextBox3 As System.Windows.Forms.RichTextBox
     Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
@@ -105,4 +131,48 @@ Partial Public Class Form1
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label_RoundNumber As System.Windows.Forms.Label
+
+    Private Const WM_GETTEXT As Integer = 13
+    Private Const WM_GETTEXTLENGTH As Integer = 14
+    Public Shared VersionNo As String = " v1.06"
+    Public Shared PictureSpins(5) As PictureBox
+    Public PlaySoundsYN(6) As CheckBox
+    Public FindFile(6) As Button
+    Public TestSound(6) As Button
+    Public Const SND_ASYNC As Integer = &H1
+    Public Const SND_FILENAME As Integer = &H20000
+    Public Shared CherubNumber As Integer = 0
+    Public Shared DevilPoints As Integer = 0
+
+    ''' <summary>
+    ''' VZones button 10 is the sound button; DapiIsButtonActive takes a Short.
+    ''' </summary>
+    Enum tButtons As Short
+        SoundButton = 10
+    End Enum
+
+    Private Declare Ansi Function DapiStart Lib "vzdapiold.dll" (ByVal AppName As String) As Boolean
+    Private Declare Ansi Function DapiStop Lib "vzdapiold.dll" () As Integer
+    Private Declare Ansi Function DapiIsVZThere Lib "vzdapiold.dll" () As Boolean
+    Private Declare Ansi Function DapiSpeak Lib "vzdapiold.dll" (ByVal txt As String, ByVal Timeout As Integer) As Boolean
+    Private Declare Ansi Function DapiThink Lib "vzdapiold.dll" (ByVal txt As String, ByVal Timeout As Integer) As Boolean
+    Private Declare Ansi Function DapiPressButton Lib "vzdapiold.dll" (ByVal ButtonNumber As Short) As Boolean
+    Private Declare Ansi Function DapiIsButtonActive Lib "vzdapiold.dll" (ByVal ButtonNumber As Short) As Boolean
+    Private Declare Ansi Function DapiSetVZWindow Lib "vzdapiold.dll" (ByVal Window As Integer) As Boolean
+    Private Declare Ansi Function DapiGetVZWindowList Lib "vzdapiold.dll" (ByVal Buffer As String, ByVal length As Integer, ByVal Timeout As Integer) As String
+
+    ''' <summary>
+    ''' lpWindowName is passed as LPStr so that vbNullString reaches the call as NULL.
+    ''' </summary>
+    Public Declare Ansi Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal lpClassName As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpWindowName As String) As Integer
+    Public Declare Ansi Function SetWindowText Lib "user32" Alias "SetWindowTextA" (ByVal hwnd As Integer, ByVal lpString As String) As Integer
+    Public Declare Ansi Function SendMessageByNum Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+    Public Declare Ansi Function SendMessageByString Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As String) As Integer
+
+    Private Declare Auto Function PlaySound Lib "winmm.dll" (ByVal lpszSoundName As String, ByVal hModule As Integer, ByVal dwFlags As Integer) As Integer
+
+    <STAThread()> _
+    Public Shared Sub Main()
+        Application.Run(New Form1())
+    End Sub
 End Class
