@@ -189,9 +189,9 @@ Partial Public Class Form1
     Private Declare Ansi Function DapiStop Lib "vzdapi.dll" () As Integer
     Private Declare Ansi Function DapiIsVZThere Lib "vzdapi.dll" () As Boolean
     Private Declare Ansi Function DapiGetText Lib "vzdapi.dll" (ByVal Buffer As String, ByVal length As Integer, ByVal Timeout As Integer) As String
-    Private Declare Ansi Function DapiSpeak Lib "vzdapi.dll" (ByVal txt As String, ByVal Timeout As Integer) As Boolean
+    Private Declare Ansi Function DapiSpeak Lib "vzdapi.dll" (<MarshalAs(UnmanagedType.LPStr)> ByVal txt As String, ByVal Timeout As Integer) As Boolean
     Private Declare Ansi Function DapiThink Lib "vzdapi.dll" (ByVal txt As String, ByVal Timeout As Integer) As Boolean
-    Private Declare Ansi Function DapiESP Lib "vzdapi.dll" (ByVal Avatar As String, ByVal txt As String, ByVal Timeout As Integer) As Boolean
+    Private Declare Ansi Function DapiESP Lib "vzdapi.dll" (ByVal Avatar As String, <MarshalAs(UnmanagedType.LPStr)> ByVal txt As String, ByVal Timeout As Integer) As Boolean
     Private Declare Ansi Function DapiPressButton Lib "vzdapi.dll" (ByVal ButtonNumber As Short) As Boolean
     Private Declare Ansi Function DapiIsButtonActive Lib "vzdapi.dll" (ByVal ButtonNumber As Short) As Boolean
 
