@@ -236,7 +236,7 @@ namespace SlingoCard {
         CharSet = CharSet.Ansi,
         ExactSpelling = true,
         CallingConvention = CallingConvention.StdCall, SetLastError = true)]
-        private static extern bool DapiSpeak([MarshalAs(UnmanagedType.VBByRefStr)]ref string txt, int Timeout);
+        private static extern bool DapiSpeak([MarshalAs(UnmanagedType.LPStr)] string txt, int Timeout);
 
         [DllImport("vzdapiold.dll",
         EntryPoint = "DapiThink",
@@ -251,7 +251,7 @@ namespace SlingoCard {
         ExactSpelling = true,
         CallingConvention = CallingConvention.StdCall, SetLastError = true)]
         private static extern bool DapiESP([MarshalAs(UnmanagedType.VBByRefStr)]ref string Avatar,
-                                            [MarshalAs(UnmanagedType.VBByRefStr)]ref string txt, int Timeout);
+                                            [MarshalAs(UnmanagedType.LPStr)] string txt, int Timeout);
 
         [DllImport("vzdapiold.dll",
         EntryPoint = "DapiPressButton",
@@ -2327,8 +2327,7 @@ namespace SlingoCard {
             Button_WTG.Enabled = false;
             if (DapiIsButtonActive((short)tButtons.SoundButton)) {
                 a = DateTime.Now;
-                string txt = "WTG ´";
-                DapiSpeak(ref txt, 5000);
+                DapiSpeak("WTG ´", 5000);
                 b = DateTime.Now;
                 TimeSpan timeSpan = b.Subtract(a);
                 while (timeSpan.TotalMilliseconds < 300) {
@@ -2343,8 +2342,7 @@ namespace SlingoCard {
             Button_GoodLuck.Enabled = false;
             if (DapiIsButtonActive((short)tButtons.SoundButton)) {
                 c = DateTime.Now;
-                string txt = "Good Luck Everyone ´";
-                DapiSpeak(ref txt, 5000);
+                DapiSpeak("Good Luck Everyone ´", 5000);
                 d = DateTime.Now;
                 TimeSpan timeSpan = d.Subtract(c);
                 while (timeSpan.TotalMilliseconds < 300) {
@@ -2361,12 +2359,10 @@ namespace SlingoCard {
                 f = DateTime.Now;
                 // Spoken naming the host with the sound button active, otherwise ESPed to the host.
                 if (DapiIsButtonActive((short)tButtons.SoundButton)) {
-                    string txt = "Thank you for hosting " + _TB_HostName.Text + "·";
-                    DapiSpeak(ref txt, 5000);
+                    DapiSpeak("Thank you for hosting " + _TB_HostName.Text + "·", 5000);
                 } else {
                     string Avatar = _TB_HostName.Text;
-                    string txt = "Thank you for hosting ·";
-                    DapiESP(ref Avatar, ref txt, 5000);
+                    DapiESP(ref Avatar, "Thank you for hosting ·", 5000);
                 }
                 g = DateTime.Now;
                 TimeSpan timeSpan = g.Subtract(f);
@@ -2509,7 +2505,7 @@ namespace SlingoCard {
                         aTextBox = _TB_HostName;
                         PointsShow = aTextBox.Text;
                         SlingoGrid = "SlingoGrid:" + LabelNumber.ToString();
-                        DapiESP(ref PointsShow, ref SlingoGrid, 5000);
+                        DapiESP(ref PointsShow, SlingoGrid, 5000);
                         aTextBox.Text = PointsShow;
                         PutPoints += 200;
                         TMP = CountSlingos();
@@ -2562,7 +2558,7 @@ namespace SlingoCard {
                                 aTextBox = _TB_HostName;
                                 PointsShow = aTextBox.Text;
                                 SlingoGrid = "SlingoGrid:" + LabelNumber.ToString();
-                                DapiESP(ref PointsShow, ref SlingoGrid, 5000);
+                                DapiESP(ref PointsShow, SlingoGrid, 5000);
                                 aTextBox.Text = PointsShow;
                                 PutPoints += 200;
                                 SlingoBonus = CountSlingos() - TMP;
@@ -2619,7 +2615,7 @@ namespace SlingoCard {
                         ShowCardNew(Mid(_RichTextBox1.Text, busy + HostHeaderLength, empty - busy - HostHeaderLength));
                         txt = "** Slingo Card Initialized **";
                     }
-                    DapiESP(ref Avatar, ref txt, 5000);
+                    DapiESP(ref Avatar, txt, 5000);
                     Button_Register.Enabled = false;
                     Button_GetSpins.Enabled = true;
                     Button_Register.SendToBack();
@@ -2783,7 +2779,7 @@ namespace SlingoCard {
                 txt = "Slingo|Paid For Round";
                 sh5 = sh5 - RoundPaid(RoundNumber);
             }
-            DapiESP(ref Avatar, ref txt, 5000);
+            DapiESP(ref Avatar, txt, 5000);
             SetFilled(Mid(SpinCode, sh1 + 1, sh2 - sh1 - 1));
             _TB_FreeSpins.Text = PseudoFreeSpin.ToString();
             _TB_Points.Text = sh5.ToString();
@@ -2981,7 +2977,7 @@ namespace SlingoCard {
                     }
                 }
             }
-            DapiESP(ref Avatar, ref txt, 5000);
+            DapiESP(ref Avatar, txt, 5000);
 
             SetFilled(Mid(SpinCode, BarPos1 + 1, BarPos2 - BarPos1 - 1));
 
@@ -3235,8 +3231,8 @@ namespace SlingoCard {
         }
 
         private bool PlayWav(string fileFullPath) {
-            // A bare name is taken from the default path.
-            if (InStr(fileFullPath, "\\") == 0) {
+            // A bare name is taken from the default path; "/" marks a full path here too.
+            if (InStr(fileFullPath, "\\") == 0 & InStr(fileFullPath, "/") == 0) {
                 fileFullPath = DefaultPath + "\\" + fileFullPath;
             }
             int Return_Value = 0;
@@ -3320,11 +3316,11 @@ namespace SlingoCard {
                 _RichTextBox1.AppendText("Wav " + i.ToString() + " = " + TB_Sounds[i].Text + "\n");
             }
 
-            _RichTextBox1.SaveFile(DefaultPath + "\\" + "MiniSlingoCard" + ".hsf", RichTextBoxStreamType.PlainText);
+            File.WriteAllText(DefaultPath + "\\" + "MiniSlingoCard" + ".hsf", _RichTextBox1.Text);
         }
 
         private void LoadSettings() {
-            _RichTextBox1.LoadFile(DefaultPath + "\\" + "MiniSlingoCard" + ".hsf", RichTextBoxStreamType.PlainText);
+            _RichTextBox1.Text = File.ReadAllText(DefaultPath + "\\" + "MiniSlingoCard" + ".hsf");
             if (InStr(_RichTextBox1.Text, "\n" + "Always On Top = " + true.ToString() + "\n") > 0) {
                 MI_AlwaysOnTop.Checked = true;
                 this.TopMost = true;
@@ -3427,8 +3423,8 @@ namespace SlingoCard {
                         try {
                             streamImage = new FileStream(PictureFile.FileName, FileMode.Open);
                             Image newImage = Image.FromStream(streamImage);
-                            // Saved as JPEG, then reloaded so the card shows what is stored.
-                            newImage.Save(DefaultPath + "\\" + "MiniSlingoPic" + PictureNumber.ToString() + ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg);
+                            // Saved as JPEG (by a native call, so joined with Path.Combine), then reloaded.
+                            newImage.Save(Path.Combine(DefaultPath, "MiniSlingoPic" + PictureNumber.ToString() + ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg);
                             streamImage.Close();
                             streamImage = new FileStream(DefaultPath + "\\" + "MiniSlingoPic" + PictureNumber.ToString() + ".jpg", FileMode.Open);
                             newImage = Image.FromStream(streamImage);
@@ -3475,7 +3471,7 @@ namespace SlingoCard {
                         try {
                             fs = new FileStream(dlg.FileName, FileMode.Open);
                             Image NewPic = Image.FromStream(fs);
-                            NewPic.Save(DefaultPath + "\\" + "MiniSlingoPic0.jpg", System.Drawing.Imaging.ImageFormat.Jpeg);
+                            NewPic.Save(Path.Combine(DefaultPath, "MiniSlingoPic0.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg);
                             fs.Close();
                             fs = new FileStream(DefaultPath + "\\" + "MiniSlingoPic0.jpg", FileMode.Open);
                             NewPic = Image.FromStream(fs);
