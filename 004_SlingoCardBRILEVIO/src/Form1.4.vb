@@ -153,6 +153,7 @@ Partial Public Class Form1
         Me.RichTextBox1.Size = New System.Drawing.Size(42, 30)
         Me.RichTextBox1.TabIndex = 11
         Me.RichTextBox1.Text = "RichTextBox1"
+        Me.RichTextBox1.WordWrap = False
         '
         'CB_RenameWindows
         '

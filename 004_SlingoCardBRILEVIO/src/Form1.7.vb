@@ -16,9 +16,9 @@ Partial Public Class Form1
 #Region "Sound Methods/Properties"
     Private Function PlayWav(ByVal fileFullPath As String) As Boolean
 
-        ' A value with no backslash counts as a bare file name and is looked up in DefaultPath;
-        ' the default sound names are stored this way.
-        If InStr(fileFullPath, "\") = 0 Then
+        ' A value with no slash or backslash counts as a bare file name and is looked up in
+        ' DefaultPath; the default sound names are stored this way.
+        If InStr(fileFullPath, "\") = 0 And InStr(fileFullPath, "/") = 0 Then
             ' if only the file name is given
             ' then append the default file location
             fileFullPath = DefaultPath & "\" & fileFullPath
@@ -176,9 +176,9 @@ Partial Public Class Form1
                 ' "(4) + the digit(1) + " = "(3); e.g. a hit at 200 puts the path at 209. This
                 ' holds only for one-digit indexes, which 0 to 6 keeps.
                 start = start + 9
-                ' Relies on every line ending in vbLf, as SaveSettings writes it; the path runs up
-                ' to, not including, that vbLf.
-                er = InStr(start, RichTextBox1.Text, vbLf)
+                ' The path runs up to, not including, the next vbLf; one is added for the last
+                ' line, whose vbLf LoadFile may drop.
+                er = InStr(start, RichTextBox1.Text & vbLf, vbLf)
                 TB_Sounds(i).Text = Mid(RichTextBox1.Text, start, er - start)
             End If
         Next
@@ -243,7 +243,7 @@ Partial Public Class Form1
                         thisImage = Image.FromStream(fs)
                         ' Saves a JPEG copy under SlingoPic plus the index, then loads the shown
                         ' image back from that copy, so the display matches what is stored.
-                        thisImage.Save(DefaultPath & "\SlingoPic" & indx.ToString & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                        thisImage.Save(Path.Combine(DefaultPath, "SlingoPic" & indx.ToString & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                         fs.Close()
 
                         fs = New FileStream(DefaultPath & "\SlingoPic" & indx.ToString & ".jpg", FileMode.Open)
@@ -286,7 +286,7 @@ Partial Public Class Form1
                         fs = New FileStream(ofd.FileName, FileMode.Open)
                         Dim thisImage As Image
                         thisImage = Image.FromStream(fs)
-                        thisImage.Save(DefaultPath & "\SlingoPic0.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                        thisImage.Save(Path.Combine(DefaultPath, "SlingoPic0.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                         fs.Close()
                         fs = New FileStream(DefaultPath & "\SlingoPic0.jpg", FileMode.Open)
                         thisImage = Image.FromStream(fs)
