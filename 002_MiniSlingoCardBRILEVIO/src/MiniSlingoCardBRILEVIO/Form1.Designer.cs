@@ -869,6 +869,7 @@ namespace MiniSlingoCardBRILEVIO
 			this.RichTextBox1.Size = new System.Drawing.Size(42, 30);
 			this.RichTextBox1.TabIndex = 11;
 			this.RichTextBox1.Text = "RichTextBox1";
+			this.RichTextBox1.WordWrap = false;
 			//
 			//CB_RenameWindows
 			//
