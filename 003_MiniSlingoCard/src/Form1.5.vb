@@ -8,7 +8,7 @@ Partial Public Class Form1
     Private d As Date
 
     Private Declare Function DapiGetText Lib "vzdapiold.dll" (ByVal Buffer As String, ByVal length As Integer, ByVal Timeout As Integer) As String
-    Private Declare Function DapiESP Lib "vzdapiold.dll" (ByVal Avatar As String, ByVal txt As String, ByVal Timeout As Integer) As Boolean
+    Private Declare Function DapiESP Lib "vzdapiold.dll" (ByVal Avatar As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal txt As String, ByVal Timeout As Integer) As Boolean
     Public Shared CardGrid(25) As Label
     Public Shared LabelClicked As Boolean
     Public Shared LabelSpins(5) As Label
@@ -179,8 +179,8 @@ AllSpinned:
         CardCode = Replace(CardCode, "-", "|")
         JackpotCode = ""
 
-        For i = 1 To 5
-            For j = 0 To 4
+        For j = 0 To 4
+            For i = 1 To 5
                 Temp = Asc(Mid(CardCode, i + (j * 5), 1))
                 If Temp > 100 Then
                     Temp -= 100

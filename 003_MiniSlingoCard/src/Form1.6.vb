@@ -345,7 +345,8 @@ Partial Public Class Form1
 
   Private Function PlayWav(ByVal fileFullPath As String) As Boolean
     'This will play the sound file.
-    If InStr(fileFullPath, "\") = 0 Then
+    ' A bare name is taken from the default path; "/" marks a full path too.
+    If InStr(fileFullPath, "\") = 0 And InStr(fileFullPath, "/") = 0 Then
       fileFullPath = DefaultPath & "\" & fileFullPath
     End If
     Dim Return_Value As Integer = 0
@@ -438,12 +439,14 @@ Partial Public Class Form1
       RichTextBox1.AppendText("Wav " & i.ToString & " = " & TB_Sounds(i).Text & vbLf)
     Next
 
-    RichTextBox1.SaveFile(DefaultPath & "\" & "MiniSlingoCard" & ".hsf", RichTextBoxStreamType.PlainText)
+    ' Written and read as plain text: Mono's RichTextBox.SaveFile wraps lines and LoadFile drops
+    ' the last line end.
+    File.WriteAllText(DefaultPath & "\" & "MiniSlingoCard" & ".hsf", RichTextBox1.Text)
 
   End Function
 
   Private Function LoadSettings()
-    RichTextBox1.LoadFile(DefaultPath & "\" & "MiniSlingoCard" & ".hsf", RichTextBoxStreamType.PlainText)
+    RichTextBox1.Text = File.ReadAllText(DefaultPath & "\" & "MiniSlingoCard" & ".hsf")
     If InStr(RichTextBox1.Text, vbLf & "Always On Top = " & True.ToString & vbLf) > 0 Then
       MI_AlwaysOnTop.Checked = True
       Me.TopMost = True
@@ -558,7 +561,7 @@ Partial Public Class Form1
             Dim newImage As Image = Image.FromStream(streamImage)
             ' Always saved as JPEG under MiniSlingoPic plus the picture number, replacing any
             ' earlier custom picture.
-            newImage.Save(DefaultPath & "\" & "MiniSlingoPic" & PictureNumber.ToString & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+            newImage.Save(Path.Combine(DefaultPath, "MiniSlingoPic" & PictureNumber.ToString & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
             streamImage.Close()
             ' Reloads from the saved JPEG so the card shows what is stored, whatever the source
             ' format was.

@@ -37,7 +37,7 @@ Partial Public Class Form1
                     Try
                         fs = New FileStream(dlg.FileName, FileMode.Open)
                         Dim NewPic As Image = Image.FromStream(fs)
-                        NewPic.Save(DefaultPath + "\" + "MiniSlingoPic0.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                        NewPic.Save(Path.Combine(DefaultPath, "MiniSlingoPic0.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                         fs.Close()
                         ' Reloads the saved JPEG copy so the board shows the same image later
                         ' sessions will load.

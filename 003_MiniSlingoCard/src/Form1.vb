@@ -154,7 +154,7 @@ Partial Public Class Form1
     Private Declare Ansi Function DapiStart Lib "vzdapiold.dll" (ByVal AppName As String) As Boolean
     Private Declare Ansi Function DapiStop Lib "vzdapiold.dll" () As Integer
     Private Declare Ansi Function DapiIsVZThere Lib "vzdapiold.dll" () As Boolean
-    Private Declare Ansi Function DapiSpeak Lib "vzdapiold.dll" (ByVal txt As String, ByVal Timeout As Integer) As Boolean
+    Private Declare Ansi Function DapiSpeak Lib "vzdapiold.dll" (<MarshalAs(UnmanagedType.LPStr)> ByVal txt As String, ByVal Timeout As Integer) As Boolean
     Private Declare Ansi Function DapiThink Lib "vzdapiold.dll" (ByVal txt As String, ByVal Timeout As Integer) As Boolean
     Private Declare Ansi Function DapiPressButton Lib "vzdapiold.dll" (ByVal ButtonNumber As Short) As Boolean
     Private Declare Ansi Function DapiIsButtonActive Lib "vzdapiold.dll" (ByVal ButtonNumber As Short) As Boolean
