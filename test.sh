@@ -4,6 +4,8 @@ set -e
 cd "$(dirname "$0")"
 sh stubs/build.sh
 for project in \
+        001_SlingoCard/src/SlingoCard.csproj \
+        003_MiniSlingoCard/src/MiniSlingoCard.vbproj \
         004_SlingoCardBRILEVIO/src/SlingoCardBRILEVIO.vbproj; do
     dotnet build -nologo -v q "$project"
 done

@@ -2394,6 +2394,7 @@ namespace SlingoCard {
                 MI_AlwaysOnTop.Checked = false;
                 this.TopMost = false;
             }
+            SaveSettings();
         }
 
         private void MI_ViewWindowSelect_Click(object sender, EventArgs e) {

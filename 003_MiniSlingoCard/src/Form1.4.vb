@@ -422,6 +422,7 @@ Partial Public Class Form1
             MI_AlwaysOnTop.Checked = False
             Me.TopMost = False
         End If
+        SaveSettings()
     End Sub
 
     Private Sub MI_ViewWindowSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MI_ViewWindowSelect.Click

@@ -339,6 +339,7 @@ Partial Public Class Form1
             MI_AlwaysOnTop.Checked = False
             Me.TopMost = False
         End If
+        SaveSettings()
 
     End Sub
 

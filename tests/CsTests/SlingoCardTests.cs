@@ -235,6 +235,7 @@ namespace CsTests
             File.WriteAllText("boing.wav", "");
             form.MI_AlwaysOnTop.PerformClick();
             Assert.True(form.TopMost);
+            Assert.Contains("\nAlways On Top = True\n", Read("MiniSlingoCard.hsf"));
             form.MI_Animation.PerformClick();
             form.MI_PlaySounds.PerformClick();
             Assert.Contains("\nAlways On Top = True\nReName Windows = False\nDevil Animation = False\nAll Sounds = False\n", Read("MiniSlingoCard.hsf"));

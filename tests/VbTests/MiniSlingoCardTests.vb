@@ -197,6 +197,7 @@ Public Class MiniSlingoCardTests
         File.WriteAllText("boing.wav", "")
         form.MI_AlwaysOnTop.PerformClick()
         Assert.True(form.TopMost)
+        Assert.Contains(vbLf & "Always On Top = True" & vbLf, Read("MiniSlingoCard.hsf"))
         form.MI_Animation.PerformClick()
         form.MI_PlaySounds.PerformClick()
         Dim saved As String = Read("MiniSlingoCard.hsf")

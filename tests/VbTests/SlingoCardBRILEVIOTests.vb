@@ -375,6 +375,7 @@ Public Class SlingoCardBRILEVIOTests
         Wavs()
         Answer(AddressOf form.MI_AlwaysOnTop.PerformClick)
         Assert.True(form.TopMost)
+        Assert.Contains(vbLf & "Always On Top = True" & vbLf, Read("SlingoCard.hsf"))
         Answer(AddressOf form.MI_Animation.PerformClick)
         Assert.Contains(vbLf & "Devil Animation = False" & vbLf, Read("SlingoCard.hsf"))
         Answer(AddressOf form.MI_PlaySounds.PerformClick)
