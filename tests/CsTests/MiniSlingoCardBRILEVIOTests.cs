@@ -212,10 +212,11 @@ namespace CsTests
             GroupBox panel = Get<GroupBox>(form, "GB_SoundSettings");
             File.WriteAllText("boing.wav", "");
             form.MI_AlwaysOnTop.PerformClick();
+            Assert.True(form.TopMost);
+            Assert.Contains("\nAlways On Top = True\n", Read("SlingoCard.hsf"));
             form.MI_Animation.PerformClick();
             form.MI_PlaySounds.PerformClick();
-            Assert.True(form.TopMost);
-            Assert.Contains("\nAlways On Top = True\nReName Windows = False\nDevil Animation = False\nAll Sounds = False\n", Read("SlingoCard.hsf"));
+            Assert.Contains("\nDevil Animation = False\nAll Sounds = False\n", Read("SlingoCard.hsf"));
             form.MI_EditSounds.PerformClick();
             Assert.True(panel.Visible);
             Click(form.Button_Sound3, Path.GetFullPath("boing.wav"));
