@@ -5,6 +5,7 @@ cd "$(dirname "$0")"
 sh stubs/build.sh
 for project in \
         001_SlingoCard/src/SlingoCard.csproj \
+        002_MiniSlingoCardBRILEVIO/src/MiniSlingoCardBRILEVIO.csproj \
         003_MiniSlingoCard/src/MiniSlingoCard.vbproj \
         004_SlingoCardBRILEVIO/src/SlingoCardBRILEVIO.vbproj; do
     dotnet build -nologo -v q "$project"
