@@ -40,6 +40,33 @@ namespace CsTests
             return File.Exists(name) ? File.ReadAllText(name) : "";
         }
 
+        /// <summary>A control the form keeps in a plain field.</summary>
+        public static T Get<T>(Form form, string name)
+        {
+            return (T)form.GetType().GetField("_" + name, Hidden).GetValue(form);
+        }
+
+        public static string Text(Form form, string name)
+        {
+            return Get<Control>(form, name).Text;
+        }
+
+        public static void Chat(params string[] lines)
+        {
+            File.AppendAllText("chat.txt", string.Join("\r\n", lines) + "\r\n");
+        }
+
+        /// <summary>
+        /// The host's spins, then its timer line. A spin code's first character less 5 is the
+        /// offset the other five are read against: with "A", "=" is 1, "L" D, "M" C, "N" S, "O" J,
+        /// "P" G, "Q" F.
+        /// </summary>
+        public static void Spins(string code, string filled, int free, int round, int points)
+        {
+            Chat("ESP from HOST: SlingoSpins|" + code + "|" + filled + "|" + free + "|" + round + "|" + points,
+                 "HOST: ** Timer Started for Round " + round + " - Get Your Spins Now **");
+        }
+
         /// <summary>Shows a new form as Main does, which runs its Load handler.</summary>
         public static T Start<T>(params object[] replies) where T : Form, new()
         {

@@ -16,32 +16,6 @@ namespace CsTests
         private const string Numbers = "3456789:;<=>?@ABCDEFGHIJK";
         private static readonly string Zeros = new string('0', 25);
 
-        /// <summary>A control the form keeps in a field.</summary>
-        private static T Get<T>(Form1 form, string name)
-        {
-            return (T)typeof(Form1).GetField("_" + name, BindingFlags.NonPublic | BindingFlags.Instance).GetValue(form);
-        }
-
-        private static string Text(Form1 form, string name)
-        {
-            return Get<Control>(form, name).Text;
-        }
-
-        private static void Chat(params string[] lines)
-        {
-            File.AppendAllText("chat.txt", string.Join("\r\n", lines) + "\r\n");
-        }
-
-        /// <summary>
-        /// The host's spins, then its timer line. A spin code's first character less 5 is the
-        /// offset of the other five: with "A", "=" is 1, "L" D, "M" C, "N" S, "O" J, "P" G, "Q" F.
-        /// </summary>
-        private static void Spins(string code, string filled, int free, int round, int points)
-        {
-            Chat("ESP from HOST: SlingoSpins|" + code + "|" + filled + "|" + free + "|" + round + "|" + points,
-                 "HOST: ** Timer Started for Round " + round + " - Get Your Spins Now **");
-        }
-
         /// <summary>A new world with the default sound files, and the card of the line registered.</summary>
         private static Form1 Registered(string cardLine = "HOST: Todays Slingo Card is |" + Numbers + "|")
         {

@@ -19,32 +19,6 @@ namespace CsTests
         private const string NewCard = "3456734567345673456734567";
         private static readonly string Zeros = new string('0', 25);
 
-        /// <summary>A control the form keeps in a plain field.</summary>
-        private static T Get<T>(Form1 form, string name)
-        {
-            return (T)typeof(Form1).GetField("_" + name, BindingFlags.NonPublic | BindingFlags.Instance).GetValue(form);
-        }
-
-        private static string Text(Form1 form, string name)
-        {
-            return Get<Control>(form, name).Text;
-        }
-
-        private static void Chat(params string[] lines)
-        {
-            File.AppendAllText("chat.txt", string.Join("\r\n", lines) + "\r\n");
-        }
-
-        /// <summary>
-        /// The host's spins and timer lines. A spin code's first character less 5 is the offset the
-        /// other five are read against: with "A", "=" is 1, "L" D, "M" C, "N" S, "O" J, "P" G, "Q" F.
-        /// </summary>
-        private static void Spins(string code, string filled, int free, int round, int points)
-        {
-            Chat("ESP from HOST: SlingoSpins|" + code + "|" + filled + "|" + free + "|" + round + "|" + points,
-                 "HOST: ** Timer Started for Round " + round + " - Get Your Spins Now **");
-        }
-
         /// <summary>A new world with the default sound files, and a card registered with HOST.</summary>
         private static Form1 Registered(string code = NewCard)
         {
