@@ -8,7 +8,7 @@
  *
  * The "world" is a folder of plain files, named by the environment variable
  * VZONES_DIR (read at each call; default "."):
- *   chat.txt     the chat; DapiGetText reads it, DapiSpeak/DapiThink/DapiESP
+ *   chat.txt     the chat; DapiGetText reads it, DapiSpeak/DapiESP
  *                append lines ending "\r\n"
  *   avatars.txt  logged-in avatars, one per line, in login order
  *   buttons.txt  numbers of the active buttons, one per line
@@ -190,11 +190,6 @@ int DapiStop(void)
     return 0;
 }
 
-int DapiIsVZThere(void)
-{
-    return 1;
-}
-
 /* The last length - 1 characters of chat.txt; buffer is left alone. */
 char *DapiGetText(char *buffer, int length, int timeout)
 {
@@ -230,28 +225,11 @@ int DapiSpeak(char *txt, int timeout)
     return 1;
 }
 
-int DapiThink(char *txt, int timeout)
-{
-    char *name = avatar(selected_window);
-
-    (void)timeout;
-    append_world_file("chat.txt", "%s thinks: %s\r\n", name ? name : "Player",
-                      txt ? txt : "");
-    free(name);
-    return 1;
-}
-
 int DapiESP(char *avatarName, char *txt, int timeout)
 {
     (void)timeout;
     append_world_file("chat.txt", "ESP to %s: %s\r\n",
                       avatarName ? avatarName : "", txt ? txt : "");
-    return 1;
-}
-
-int DapiPressButton(short n)
-{
-    (void)n;
     return 1;
 }
 
@@ -422,15 +400,4 @@ int PlaySound(char *name, int hModule, int flags)
         append_world_file("sounds.txt", "%s\n", path);
     free(path);
     return played;
-}
-
-int PlaySoundA(char *name, int hModule, int flags)
-{
-    return PlaySound(name, hModule, flags);
-}
-
-/* Mono on Linux passes CharSet.Auto strings as UTF-8 too. */
-int PlaySoundW(char *name, int hModule, int flags)
-{
-    return PlaySound(name, hModule, flags);
 }
