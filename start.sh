@@ -7,4 +7,4 @@ top=$(cd "$(dirname "$0")" && pwd)
 src=$(echo "$top/$1"_*/src)
 sh "$top/stubs/build.sh"
 dotnet build -nologo -v q "$src"
-LD_LIBRARY_PATH="$top/stubs${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}" MONO_IOMAP=all exec mono "$src"/bin/Debug/net48/*.exe
+LD_LIBRARY_PATH="$top/stubs${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}" MONO_IOMAP=all FONTCONFIG_FILE="$top/stubs/fonts.conf" exec mono "$src"/bin/Debug/net48/*.exe

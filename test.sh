@@ -12,7 +12,8 @@ for project in \
 done
 LD_LIBRARY_PATH="$PWD/stubs${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 MONO_IOMAP=all
-export LD_LIBRARY_PATH MONO_IOMAP
+FONTCONFIG_FILE="$PWD/stubs/fonts.conf"
+export LD_LIBRARY_PATH MONO_IOMAP FONTCONFIG_FILE
 for tests in tests/*/*.*proj; do
     xvfb-run -a dotnet test -nologo "$tests"
 done
