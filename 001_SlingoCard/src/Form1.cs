@@ -3404,7 +3404,7 @@ namespace SlingoCard {
         }
 
         private void GamePics_DoubleClick(object sender, EventArgs e) {
-            int PictureNumber = CInt(Mid(((PictureBox)sender).Name, 12));
+            int PictureNumber = Array.IndexOf(GamePics, sender);
             switch (MessageBox.Show("Do you want to use the default image ?", "", MessageBoxButtons.YesNoCancel)) {
                 case DialogResult.Yes:
                     // Deleting the saved file keeps the default after a restart.
@@ -3459,6 +3459,7 @@ namespace SlingoCard {
                     _PB_CherubbeatsDevil.BringToFront();
                     _PB_CherubbeatsDevil.Visible = true;
                     this.Refresh();
+                    Application.DoEvents();
                     System.Threading.Thread.Sleep(2000);
                     _PB_CherubbeatsDevil.SendToBack();
                     _PB_CherubbeatsDevil.Visible = false;
@@ -3482,6 +3483,7 @@ namespace SlingoCard {
                             _PB_CherubbeatsDevil.BringToFront();
                             _PB_CherubbeatsDevil.Visible = true;
                             this.Refresh();
+                            Application.DoEvents();
                             System.Threading.Thread.Sleep(2000);
                             _PB_CherubbeatsDevil.SendToBack();
                             _PB_CherubbeatsDevil.Visible = false;
@@ -3513,6 +3515,7 @@ namespace SlingoCard {
             _PB_CherubbeatsDevil.BringToFront();
             _PB_CherubbeatsDevil.Visible = true;
             this.Refresh();
+            Application.DoEvents();
             System.Threading.Thread.Sleep(2000);
             _PB_CherubbeatsDevil.SendToBack();
             _PB_CherubbeatsDevil.Visible = false;

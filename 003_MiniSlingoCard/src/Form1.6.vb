@@ -538,7 +538,7 @@ Partial Public Class Form1
   End Sub
   Private Sub GamePics_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
     'This will get called if you double click a Picture
-    Dim PictureNumber As Integer = CInt(Mid(CType(sender, PictureBox).Name, 12))
+    Dim PictureNumber As Integer = Array.IndexOf(GamePics, sender)
     Select Case MsgBox("Do you want to use the default image ?", MsgBoxStyle.YesNoCancel)
       Case MsgBoxResult.Yes
         'User wants default image.

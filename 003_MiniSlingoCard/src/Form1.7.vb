@@ -21,9 +21,10 @@ Partial Public Class Form1
                 'show the pic for two seconds
                 PB_CherubbeatsDevil.BringToFront()
                 PB_CherubbeatsDevil.Visible = True
-                ' Repaints now, because the sleep below blocks the UI thread and the picture would
-                ' otherwise never be drawn.
+                ' Refresh and DoEvents paint it now, because the sleep below blocks the UI thread
+                ' and the picture would otherwise never be drawn.
                 Me.Refresh()
+                Application.DoEvents()
                 ' The form accepts no input during these two seconds.
                 Thread.Sleep(2000)
                 PB_CherubbeatsDevil.SendToBack()
@@ -50,6 +51,7 @@ Partial Public Class Form1
                         PB_CherubbeatsDevil.BringToFront()
                         PB_CherubbeatsDevil.Visible = True
                         Me.Refresh()
+                        Application.DoEvents()
                         Thread.Sleep(2000)
                         PB_CherubbeatsDevil.SendToBack()
                         PB_CherubbeatsDevil.Visible = False
@@ -86,6 +88,7 @@ Partial Public Class Form1
         PB_CherubbeatsDevil.BringToFront()
         PB_CherubbeatsDevil.Visible = True
         Me.Refresh()
+        Application.DoEvents()
         Thread.Sleep(2000)
         PB_CherubbeatsDevil.SendToBack()
         PB_CherubbeatsDevil.Visible = False

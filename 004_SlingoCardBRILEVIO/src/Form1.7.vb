@@ -220,9 +220,8 @@ Partial Public Class Form1
     End Function
 
     Private Sub GamePics_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' The same name-suffix rule as TestSound_Click gives the index into GamePics and
-        ' DefaultPictures.
-        Dim indx As Integer = CInt(Mid(CType(sender, Control).Name, 12))
+        ' The picture's place in GamePics is the index into DefaultPictures and its file's number.
+        Dim indx As Integer = Array.IndexOf(GamePics, sender)
         Select Case MsgBox("Do you want to use the default image ?", MsgBoxStyle.YesNoCancel)
             Case MsgBoxResult.Yes
                 ' Removing the custom copy leaves the default image as the one for this slot.
@@ -271,8 +270,9 @@ Partial Public Class Form1
                 GamePics(0).SizeMode = PictureBoxSizeMode.StretchImage
                 PB_CherubbeatsDevil.BringToFront()
                 PB_CherubbeatsDevil.Visible = True
-                ' Refresh paints the picture before the 2 second Sleep blocks the UI thread.
+                ' Refresh and DoEvents paint the picture before the 2 second Sleep blocks the UI thread.
                 Me.Refresh()
+                Application.DoEvents()
                 Thread.Sleep(2000)
                 PB_CherubbeatsDevil.SendToBack()
                 PB_CherubbeatsDevil.Visible = False
@@ -295,9 +295,10 @@ Partial Public Class Form1
                         GamePics(0).SizeMode = PictureBoxSizeMode.StretchImage
                         PB_CherubbeatsDevil.BringToFront()
                         PB_CherubbeatsDevil.Visible = True
-                        ' Refresh makes the picture paint before Sleep blocks the UI thread for 2
-                        ' seconds; without it nothing would appear.
+                        ' Refresh and DoEvents make the picture paint before Sleep blocks the UI
+                        ' thread for 2 seconds; without them nothing would appear.
                         Me.Refresh()
+                        Application.DoEvents()
                         Thread.Sleep(2000)
                         PB_CherubbeatsDevil.SendToBack()
                         PB_CherubbeatsDevil.Visible = False
@@ -327,8 +328,9 @@ Partial Public Class Form1
     Private Sub MI_LargeCherub_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MI_LargeCherub.Click
         PB_CherubbeatsDevil.BringToFront()
         PB_CherubbeatsDevil.Visible = True
-        ' Refresh paints the picture before the 2 second Sleep blocks the UI thread.
+        ' Refresh and DoEvents paint the picture before the 2 second Sleep blocks the UI thread.
         Me.Refresh()
+        Application.DoEvents()
         Thread.Sleep(2000)
         PB_CherubbeatsDevil.SendToBack()
         PB_CherubbeatsDevil.Visible = False

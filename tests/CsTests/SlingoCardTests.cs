@@ -256,6 +256,18 @@ namespace CsTests
         }
 
         [Fact]
+        public void DoubleClickingTheLargeCherubAsksAndTheCardGoesOn()
+        {
+            NewWorld();
+            using (var picture = new Bitmap(4, 4))
+                picture.Save("MiniSlingoPic0.jpg", System.Drawing.Imaging.ImageFormat.Jpeg);
+            Form1 form = Start<Form1>();
+            Assert.Equal(new[] { "Do you want to use the default image ?" }, DoubleClick(Get<PictureBox>(form, "PB_CherubbeatsDevil"), DialogResult.Yes));
+            Assert.False(File.Exists("MiniSlingoPic0.jpg"));
+            Assert.Contains(form, Application.OpenForms.Cast<Form>());
+        }
+
+        [Fact]
         public void SettingsFileAndPicturesAreReadAtStart()
         {
             NewWorld();

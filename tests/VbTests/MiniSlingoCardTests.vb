@@ -244,6 +244,18 @@ Public Class MiniSlingoCardTests
     End Sub
 
     <Fact>
+    Public Sub DoubleClickingTheLargeCherubAsksAndTheCardGoesOn()
+        NewWorld()
+        Using picture As New Bitmap(4, 4)
+            picture.Save("MiniSlingoPic0.jpg", Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim form = Open()
+        Assert.Equal({"Do you want to use the default image ?"}, DoubleClick(form.PB_CherubbeatsDevil, DialogResult.Yes))
+        Assert.False(File.Exists("MiniSlingoPic0.jpg"))
+        Assert.Contains(form, Application.OpenForms.Cast(Of Form)())
+    End Sub
+
+    <Fact>
     Public Sub SettingsFileAndPicturesAreReadAtStart()
         NewWorld()
         File.WriteAllText("MiniSlingoCard.hsf", String.Join(vbLf, {"", "Always On Top = True", "Devil Animation = False", "Size = Small", "Play Sound 1 = False", "Wav 2 = boing.wav", ""}))

@@ -455,6 +455,16 @@ Public Class SlingoCardBRILEVIOTests
         Assert.Same(form.PB_Default5.Image, form.PB_GamePics5.Image)
     End Sub
 
+    <Fact>
+    Public Sub DoubleClickingTheLargeCherubAsksAndTheCardGoesOn()
+        NewWorld()
+        Picture("SlingoPic0.jpg")
+        Dim form = Start(Of SlingoCardBRILEVIO.Form1)()
+        Assert.Equal({"Do you want to use the default image ?"}, DoubleClick(form.PB_CherubbeatsDevil, DialogResult.Yes))
+        Assert.False(File.Exists("SlingoPic0.jpg"))
+        Assert.Contains(form, Application.OpenForms.Cast(Of Form)())
+    End Sub
+
     ' ---- Jobs 10 and 11: settings file, ReName check box ----
 
     <Fact>
