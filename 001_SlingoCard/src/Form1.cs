@@ -2436,6 +2436,7 @@ namespace SlingoCard {
             Button_Register.Visible = true;
             _Label_RoundNumber.SendToBack();
             JackpotCode = "";
+            SuperJoker = 0;
             _TB_FreeSpins.Text = "0";
             _TB_Points.Text = "0";
 

@@ -470,6 +470,7 @@ Partial Public Class Form1
         Label_RoundNumber.SendToBack()
         ' Clearing the code means CountSlingos paints no cell blue until a new code is set.
         JackpotCode = ""
+        SuperJoker = 0
         'Empty Key Numbers
         TB_FreeSpins.Text = "0"
         TB_Points.Text = "0"

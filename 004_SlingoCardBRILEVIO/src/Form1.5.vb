@@ -396,8 +396,8 @@ Partial Public Class Form1
 #Region " Card Manipulation"
 
     ''' <summary>
-    ''' Clears the card, the spins, the points and JackpotCode, and brings back the Register button
-    ''' for a new card.
+    ''' Clears the card, the spins (an unused super joker too), the points and JackpotCode, and
+    ''' brings back the Register button for a new card.
     ''' </summary>
     Private Function ResetCard()
 
@@ -407,6 +407,7 @@ Partial Public Class Form1
         Button_Register.Visible = True
         Label_RoundNumber.SendToBack()
         JackpotCode = ""
+        SuperJoker = 0
         TB_FreeSpins.Text = "0"
         TB_Points.Text = "0"
 

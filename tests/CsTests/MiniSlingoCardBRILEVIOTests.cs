@@ -165,7 +165,7 @@ namespace CsTests
         public void FileMenuResetsAfterYesAndExits()
         {
             Form1 form = Registered();
-            Spins("A=>?@A", Zeros, 1, 1, 700);
+            Spins("A=N?@A", Zeros, 1, 1, 700); // a super joker, left unused
             Click(form.Button_GetSpins);
             Assert.Equal(new[] { "Are you sure you want to reset ?" }, Answer(form.MI_Reset.PerformClick, DialogResult.No));
             Assert.Equal("700", Text(form, "TB_Points"));
@@ -174,6 +174,10 @@ namespace CsTests
             Assert.All(Form1.CardGrid.Skip(1).Select(cell => cell.Text).Concat(Spun()), text => Assert.Equal("", text));
             Assert.Equal(new[] { "0", "0" }, new[] { Text(form, "TB_Points"), Text(form, "TB_FreeSpins") });
             Assert.True(form.Button_Register.Visible && form.Button_Register.Enabled && !form.Button_GetSpins.Enabled);
+            Click(form.Button_Register);
+            Click(Form1.CardGrid[1]);
+            Assert.Equal("0", Text(form, "TB_Points"));
+            Assert.DoesNotContain("SlingoGrid", Read("chat.txt"));
             form.MI_Exit.PerformClick();
             Assert.True(form.IsDisposed);
             Assert.EndsWith("stop\n", Read("dapi.log"));

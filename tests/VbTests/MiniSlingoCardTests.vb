@@ -179,13 +179,17 @@ Public Class MiniSlingoCardTests
     <Fact>
     Public Sub FileMenuResetsAndExits()
         Dim form = Registered()
-        Spins("A=>?@A", Zeros, 1, 1, 700)
+        Spins("A=N?@A", Zeros, 1, 1, 700) ' a super joker, left unused
         Click(form.Button_GetSpins)
         Assert.Equal({"Are you sure you want to reset ?"}, Answer(AddressOf form.MI_Reset.PerformClick, DialogResult.Yes))
         Assert.Equal("", form.TB_HostName.Text)
         Assert.All(Cells().Concat(Spun()), Sub(text) Assert.Equal("", text))
         Assert.Equal({"0", "0"}, {form.TB_Points.Text, form.TB_FreeSpins.Text})
         Assert.True(form.Button_Register.Visible And form.Button_Register.Enabled And Not form.Button_GetSpins.Enabled)
+        Click(form.Button_Register)
+        Click(MiniSlingoCard.Form1.CardGrid(1))
+        Assert.Equal("0", form.TB_Points.Text)
+        Assert.DoesNotContain("SlingoGrid", Read("chat.txt"))
         form.MI_Exit.PerformClick()
         Assert.True(form.IsDisposed)
         Assert.EndsWith("stop" & vbLf, Read("dapi.log"))

@@ -350,7 +350,7 @@ Public Class SlingoCardBRILEVIOTests
 
     <Fact>
     Public Sub ResetClearsTheCardAfterYesAndExitCloses()
-        Dim form = Registered(Spins("SlingoSpins|" & Code(1, 2, 3, 4, 5) & "x", free:=2, round:=3, points:=900))
+        Dim form = Registered(Spins("SlingoSpins|" & Code(1, 18, 3, 4, 5) & "x", free:=2, round:=3, points:=900)) ' a super joker, left unused
         Click(form.Button_GetSpins)
         Assert.Equal({"Are you sure you want to reset ?"}, Answer(AddressOf form.MI_Reset.PerformClick, DialogResult.No))
         Assert.Equal(Host, form.TB_HostName.Text)
@@ -362,6 +362,10 @@ Public Class SlingoCardBRILEVIOTests
         Assert.Equal("0", form.TB_FreeSpins.Text)
         Assert.True(form.Button_Register.Visible AndAlso form.Button_Register.Enabled)
         Assert.False(form.Button_GetSpins.Enabled)
+        Click(form.Button_Register)
+        Click(Cell(1))
+        Assert.Equal("0", form.TB_Points.Text)
+        Assert.DoesNotContain("SlingoGrid", Read("chat.txt"))
         Answer(AddressOf form.MI_Exit.PerformClick)
         Assert.True(form.IsDisposed)
         Assert.EndsWith("stop" & vbLf, Read("dapi.log"))
