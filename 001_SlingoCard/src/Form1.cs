@@ -2247,11 +2247,14 @@ namespace SlingoCard {
                 }
             }
 
-            _TextBox11.Text = Mid(WindList, 1, 8);
-            _TextBox12.Text = Mid(WindList, 10, 8);
-            _TextBox13.Text = Mid(WindList, 19, 8);
-            _TextBox14.Text = Mid(WindList, 28, 8);
-            _TextBox15.Text = Mid(WindList, 37, 8);
+            // The same comma-separated entries that the renaming takes; the padding leaves a
+            // missing entry empty.
+            string[] Names = (WindList + ",,,,").Split(',');
+            _TextBox11.Text = Names[0];
+            _TextBox12.Text = Names[1];
+            _TextBox13.Text = Names[2];
+            _TextBox14.Text = Names[3];
+            _TextBox15.Text = Names[4];
 
             RadioButton6.PerformClick();
 

@@ -257,13 +257,14 @@ Partial Public Class Form1
             End While
         End If
 
-        ' These fixed slices assume each name takes 8 characters plus one separator, giving a
-        ' 9-character stride: 1, 10, 19, 28, 37.
-        TextBox11.Text = Mid(WindList, 1, 8)
-        TextBox12.Text = Mid(WindList, 10, 8)
-        TextBox13.Text = Mid(WindList, 19, 8)
-        TextBox14.Text = Mid(WindList, 28, 8)
-        TextBox15.Text = Mid(WindList, 37, 8)
+        ' The same comma-separated entries that the renaming takes; the padding leaves a missing
+        ' entry empty.
+        Dim Names() As String = (WindList & ",,,,").Split(","c)
+        TextBox11.Text = Names(0)
+        TextBox12.Text = Names(1)
+        TextBox13.Text = Names(2)
+        TextBox14.Text = Names(3)
+        TextBox15.Text = Names(4)
 
         ' Window 0 is selected before the name boxes are checked.
         RadioButton6.PerformClick()

@@ -306,19 +306,19 @@ namespace CsTests
         {
             NewWorld();
             File.WriteAllText("MiniSlingoCard.hsf", "\nReName Windows = True\n");
-            Write("avatars.txt", "Alice001", "Bobby002", "Carol003", "Dave0004");
-            Write("titles.txt", "Bobby002\tVZ |-| 9th Logged in - x");
+            Write("avatars.txt", "Al", "PlayerOn", "Bartholomew");
+            Write("titles.txt", "PlayerOn\tVZ |-| 9th Logged in - x");
             Form1 form = Start<Form1>();
-            Assert.Equal(new[] { "1st in - Alice001", "2nd in - Bobby002", "3rd in - Carol003", "4th in - Dave0004", "" },
+            Assert.Equal(new[] { "1st in - Al", "2nd in - PlayerOn", "3rd in - Bartholomew", "", "" },
                          new[] { "TextBox11", "TextBox12", "TextBox13", "TextBox14", "TextBox15" }.Select(name => Text(form, name)));
-            Assert.False(form.RadioButton5.Enabled);
-            Write("avatars.txt", "Alice001", "Bobby002", "Carol003", "Dave0004", "Eve00005");
+            Assert.False(form.RadioButton4.Enabled || form.RadioButton5.Enabled);
+            Write("avatars.txt", "Al", "PlayerOn", "Bartholomew", "Dave", "Eve");
             Click(form.Button_dapiRefresh);
-            Assert.Equal("5th in - Eve00005", Text(form, "TextBox15"));
+            Assert.Equal("5th in - Eve", Text(form, "TextBox15"));
             Assert.True(form.RadioButton1.Enabled && form.RadioButton5.Enabled);
-            Assert.Equal("Alice001\tVZones - Alice001 |-| 1st Logged in - Alice001\nBobby002\tVZ |-| 2nd Logged in - Bobby002\n" +
-                         "Carol003\tVZones - Carol003 |-| 3rd Logged in - Carol003\nDave0004\tVZones - Dave0004 |-| 4th Logged in - Dave0004\n" +
-                         "Eve00005\tVZones - Eve00005 |-| 5th Logged in - Eve00005\n", Read("titles.txt"));
+            Assert.Equal("Al\tVZones - Al |-| 1st Logged in - Al\nPlayerOn\tVZ |-| 2nd Logged in - PlayerOn\n" +
+                         "Bartholomew\tVZones - Bartholomew |-| 3rd Logged in - Bartholomew\nDave\tVZones - Dave |-| 4th Logged in - Dave\n" +
+                         "Eve\tVZones - Eve |-| 5th Logged in - Eve\n", Read("titles.txt"));
         }
 
         [Fact]

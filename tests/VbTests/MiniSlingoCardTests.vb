@@ -292,19 +292,19 @@ Public Class MiniSlingoCardTests
     Public Sub WorldRefreshListsAndRenamesTheAvatars()
         NewWorld()
         File.WriteAllText("MiniSlingoCard.hsf", vbLf & "ReName Windows = True" & vbLf & "Size = Full" & vbLf)
-        Write("avatars.txt", "Alice001", "Bobby002", "Carol003", "Dave0004")
-        Write("titles.txt", "Bobby002" & vbTab & "VZ |-| 9th Logged in - x")
+        Write("avatars.txt", "Al", "PlayerOn", "Bartholomew")
+        Write("titles.txt", "PlayerOn" & vbTab & "VZ |-| 9th Logged in - x")
         Dim form = Open()
-        Assert.Equal({"1st in - Alice001", "2nd in - Bobby002", "3rd in - Carol003", "4th in - Dave0004", ""},
+        Assert.Equal({"1st in - Al", "2nd in - PlayerOn", "3rd in - Bartholomew", "", ""},
                      {form.TextBox11.Text, form.TextBox12.Text, form.TextBox13.Text, form.TextBox14.Text, form.TextBox15.Text})
-        Assert.False(form.RadioButton5.Enabled)
-        Write("avatars.txt", "Alice001", "Bobby002", "Carol003", "Dave0004", "Eve00005")
+        Assert.False(form.RadioButton4.Enabled Or form.RadioButton5.Enabled)
+        Write("avatars.txt", "Al", "PlayerOn", "Bartholomew", "Dave", "Eve")
         Click(form.Button_dapiRefresh)
-        Assert.Equal("5th in - Eve00005", form.TextBox15.Text)
+        Assert.Equal("5th in - Eve", form.TextBox15.Text)
         Assert.True(form.RadioButton1.Enabled And form.RadioButton5.Enabled)
-        Assert.Equal("Alice001" & vbTab & "VZones - Alice001 |-| 1st Logged in - Alice001" & vbLf & "Bobby002" & vbTab & "VZ |-| 2nd Logged in - Bobby002" & vbLf &
-                     "Carol003" & vbTab & "VZones - Carol003 |-| 3rd Logged in - Carol003" & vbLf & "Dave0004" & vbTab & "VZones - Dave0004 |-| 4th Logged in - Dave0004" & vbLf &
-                     "Eve00005" & vbTab & "VZones - Eve00005 |-| 5th Logged in - Eve00005" & vbLf, Read("titles.txt"))
+        Assert.Equal("Al" & vbTab & "VZones - Al |-| 1st Logged in - Al" & vbLf & "PlayerOn" & vbTab & "VZ |-| 2nd Logged in - PlayerOn" & vbLf &
+                     "Bartholomew" & vbTab & "VZones - Bartholomew |-| 3rd Logged in - Bartholomew" & vbLf & "Dave" & vbTab & "VZones - Dave |-| 4th Logged in - Dave" & vbLf &
+                     "Eve" & vbTab & "VZones - Eve |-| 5th Logged in - Eve" & vbLf, Read("titles.txt"))
     End Sub
 
     <Fact>
