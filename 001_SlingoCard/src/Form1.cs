@@ -2054,13 +2054,16 @@ namespace SlingoCard {
             for (int i = 0; i <= 6; i++) {
                 if (File.Exists(DefaultPath + "\\MiniSlingoPic" + i.ToString() + ".jpg")) {
                     try {
-                        filestream = new FileStream(DefaultPath + "\\MiniSlingoPic" + i.ToString() + ".jpg", FileMode.Open);
-                        LoadedImage = Image.FromStream(filestream);
+                        filestream = new FileStream(DefaultPath + "\\MiniSlingoPic" + i.ToString() + ".jpg", FileMode.Open, FileAccess.Read);
+                        // A copy is kept: an image read from a stream needs that stream open while it is used.
+                        using (Image SavedImage = Image.FromStream(filestream))
+                            LoadedImage = new Bitmap(SavedImage);
                         filestream.Close();
                         GamePics[i].Image = LoadedImage;
                         GamePics[i].SizeMode = PictureBoxSizeMode.StretchImage;
                     } catch (Exception) {
-                        filestream.Close();
+                        // filestream is still null if no picture file has been opened yet.
+                        if (filestream != null) filestream.Close();
                         if (MessageBox.Show("The custom picture for the " + InvalidPic(i) + " Is invalid" + "\r\n" + "Using default image instead" + "\r\n" + "\r\n" + "Would you like to delete the file?", "", MessageBoxButtons.YesNo) == DialogResult.Yes) File.Delete(DefaultPath + "\\MiniSlingoPic" + i.ToString() + ".jpg");
                         GamePics[i].Image = DefaultPictures[i].Image;
                         GamePics[i].SizeMode = DefaultPictures[i].SizeMode;
@@ -3426,13 +3429,16 @@ namespace SlingoCard {
                     if ((PictureFile.ShowDialog() == DialogResult.OK) & PictureFile.FileName.Length > 0) {
                         FileStream streamImage = null;
                         try {
-                            streamImage = new FileStream(PictureFile.FileName, FileMode.Open);
+                            streamImage = new FileStream(PictureFile.FileName, FileMode.Open, FileAccess.Read);
                             Image newImage = Image.FromStream(streamImage);
                             // Saved as JPEG (by a native call, so joined with Path.Combine), then reloaded.
                             newImage.Save(Path.Combine(DefaultPath, "MiniSlingoPic" + PictureNumber.ToString() + ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg);
                             streamImage.Close();
+                            newImage.Dispose();
+                            // A copy of the reloaded picture is kept: an image read from a stream needs that stream open.
                             streamImage = new FileStream(DefaultPath + "\\" + "MiniSlingoPic" + PictureNumber.ToString() + ".jpg", FileMode.Open);
-                            newImage = Image.FromStream(streamImage);
+                            using (Image savedImage = Image.FromStream(streamImage))
+                                newImage = new Bitmap(savedImage);
                             streamImage.Close();
                             GamePics[PictureNumber].Image = newImage;
                             GamePics[PictureNumber].SizeMode = PictureBoxSizeMode.StretchImage;
@@ -3475,12 +3481,15 @@ namespace SlingoCard {
                     if (dlg.ShowDialog() == DialogResult.OK & dlg.FileName.Length > 0) {
                         FileStream fs = null;
                         try {
-                            fs = new FileStream(dlg.FileName, FileMode.Open);
+                            fs = new FileStream(dlg.FileName, FileMode.Open, FileAccess.Read);
                             Image NewPic = Image.FromStream(fs);
                             NewPic.Save(Path.Combine(DefaultPath, "MiniSlingoPic0.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg);
                             fs.Close();
+                            NewPic.Dispose();
+                            // A copy of the saved picture is shown: an image read from a stream needs that stream open.
                             fs = new FileStream(DefaultPath + "\\" + "MiniSlingoPic0.jpg", FileMode.Open);
-                            NewPic = Image.FromStream(fs);
+                            using (Image SavedPic = Image.FromStream(fs))
+                                NewPic = new Bitmap(SavedPic);
                             fs.Close();
                             GamePics[0].Image = NewPic;
                             GamePics[0].SizeMode = PictureBoxSizeMode.StretchImage;

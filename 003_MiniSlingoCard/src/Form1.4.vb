@@ -17,7 +17,7 @@ Partial Public Class Form1
         'Display the Window Selct Group Box (pre dapiinit)
         GB_WindowSelect.BringToFront()
 
-        'Get default path (place where the exe is)
+        'Get default path (the current folder, where the card keeps its files)
         DefaultPath = CurDir()
 
         'Initialise Dapi As early as possible (pre dapiinit)
@@ -37,13 +37,17 @@ Partial Public Class Form1
         For i As Integer = 0 To 6
             If (IO.File.Exists(DefaultPath & "\MiniSlingoPic" & i.ToString & ".jpg")) Then
                 Try
-                    filestream = New IO.FileStream(DefaultPath & "\MiniSlingoPic" & i.ToString & ".jpg", IO.FileMode.Open)
-                    LoadedImage = Image.FromStream(filestream)
+                    filestream = New IO.FileStream(DefaultPath & "\MiniSlingoPic" & i.ToString & ".jpg", IO.FileMode.Open, IO.FileAccess.Read)
+                    ' A copy is kept: an image read from a stream needs that stream open while it is used.
+                    Using SavedImage As Image = Image.FromStream(filestream)
+                        LoadedImage = New Bitmap(SavedImage)
+                    End Using
                     filestream.Close()
                     GamePics(i).Image = LoadedImage
                     GamePics(i).SizeMode = PictureBoxSizeMode.StretchImage
                 Catch ex As Exception
-                    filestream.Close()
+                    ' filestream is still Nothing if no picture file has been opened yet.
+                    If filestream IsNot Nothing Then filestream.Close()
                     ' The file is deleted only if the user answers Yes. Otherwise the bad file
                     ' stays and this message shows again on every start.
                     If MsgBox("The custom picture for the " & InvalidPic(i) & " Is invalid" & vbCrLf & "Using default image instead" & vbCrLf & vbCrLf & "Would you like to delete the file?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then IO.File.Delete(DefaultPath & "\MiniSlingoPic" & i.ToString & ".jpg")

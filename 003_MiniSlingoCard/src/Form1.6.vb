@@ -557,16 +557,19 @@ Partial Public Class Form1
         If (PictureFile.ShowDialog = DialogResult.OK) And PictureFile.FileName.Length > 0 Then
           Dim streamImage As System.IO.FileStream = Nothing
           Try
-            streamImage = New System.IO.FileStream(PictureFile.FileName, System.IO.FileMode.Open)
+            streamImage = New System.IO.FileStream(PictureFile.FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim newImage As Image = Image.FromStream(streamImage)
             ' Always saved as JPEG under MiniSlingoPic plus the picture number, replacing any
             ' earlier custom picture.
             newImage.Save(Path.Combine(DefaultPath, "MiniSlingoPic" & PictureNumber.ToString & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
             streamImage.Close()
+            newImage.Dispose()
             ' Reloads from the saved JPEG so the card shows what is stored, whatever the source
-            ' format was.
+            ' format was. A copy is kept: an image read from a stream needs that stream open.
             streamImage = New System.IO.FileStream(DefaultPath & "\" & "MiniSlingoPic" & PictureNumber.ToString & ".jpg", System.IO.FileMode.Open)
-            newImage = Image.FromStream(streamImage)
+            Using savedImage As Image = Image.FromStream(streamImage)
+              newImage = New Bitmap(savedImage)
+            End Using
             streamImage.Close()
             GamePics(PictureNumber).Image = newImage
             GamePics(PictureNumber).SizeMode = PictureBoxSizeMode.StretchImage

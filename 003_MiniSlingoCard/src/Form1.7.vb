@@ -36,14 +36,18 @@ Partial Public Class Form1
                 If dlg.ShowDialog() = DialogResult.OK And dlg.FileName.Length > 0 Then
                     Dim fs As FileStream = Nothing
                     Try
-                        fs = New FileStream(dlg.FileName, FileMode.Open)
+                        fs = New FileStream(dlg.FileName, FileMode.Open, FileAccess.Read)
                         Dim NewPic As Image = Image.FromStream(fs)
                         NewPic.Save(Path.Combine(DefaultPath, "MiniSlingoPic0.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                         fs.Close()
+                        NewPic.Dispose()
                         ' Reloads the saved JPEG copy so the board shows the same image later
-                        ' sessions will load.
+                        ' sessions will load. A copy of it is kept: an image read from a stream
+                        ' needs that stream open.
                         fs = New FileStream(DefaultPath + "\" + "MiniSlingoPic0.jpg", FileMode.Open)
-                        NewPic = Image.FromStream(fs)
+                        Using SavedPic As Image = Image.FromStream(fs)
+                            NewPic = New Bitmap(SavedPic)
+                        End Using
                         fs.Close()
                         GamePics(0).Image = NewPic
                         GamePics(0).SizeMode = PictureBoxSizeMode.StretchImage

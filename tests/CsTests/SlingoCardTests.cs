@@ -249,7 +249,9 @@ namespace CsTests
             DoubleClick(Get<PictureBox>(form, "PB_GamePics3"), DialogResult.Yes);
             Assert.False(File.Exists("MiniSlingoPic3.jpg"));
             Assert.Same(Get<PictureBox>(form, "PB_Default3").Image, Get<PictureBox>(form, "PB_GamePics3").Image);
-            Answer(form.MI_ChangeBigPic.PerformClick, DialogResult.No, Path.GetFullPath("pic.png"));
+            // Another program has the chosen file open for reading.
+            using (new FileStream("pic.png", FileMode.Open, FileAccess.Read, FileShare.Read))
+                Answer(form.MI_ChangeBigPic.PerformClick, DialogResult.No, Path.GetFullPath("pic.png"));
             Assert.True(File.Exists("MiniSlingoPic0.jpg"));
             Assert.NotSame(Get<PictureBox>(form, "PB_Default0").Image, big.Image);
             form.MI_LargeCherub.PerformClick();
@@ -276,12 +278,19 @@ namespace CsTests
         {
             NewWorld();
             File.WriteAllText("MiniSlingoCard.hsf", "\nAlways On Top = True\nDevil Animation = False\nSize = Small\nPlay Sound 1 = False\nWav 2 = boing.wav\n");
-            using (var picture = new Bitmap(4, 4))
+            using (var picture = new Bitmap(4, 4)) {
+                picture.Save("MiniSlingoPic0.jpg", System.Drawing.Imaging.ImageFormat.Jpeg);
                 picture.Save("MiniSlingoPic1.jpg", System.Drawing.Imaging.ImageFormat.Jpeg);
+            }
             File.WriteAllText("MiniSlingoPic2.jpg", "not a picture");
             Form1 form = new Form1();
-            Assert.Equal(new[] { "The custom picture for the Cherub Is invalid\r\nUsing default image instead\r\n\r\nWould you like to delete the file?" },
-                         Answer(form.Show, DialogResult.Yes));
+            // Another program holds picture 0 locked and has picture 1 open for reading.
+            using (new FileStream("MiniSlingoPic0.jpg", FileMode.Open, FileAccess.Read, FileShare.None))
+            using (new FileStream("MiniSlingoPic1.jpg", FileMode.Open, FileAccess.Read, FileShare.Read))
+                Assert.Equal(new[] { "Large Cherub", "Cherub" }.Select(name => "The custom picture for the " + name + " Is invalid\r\nUsing default image instead\r\n\r\nWould you like to delete the file?"),
+                             Answer(form.Show, DialogResult.No, DialogResult.Yes));
+            Assert.True(File.Exists("MiniSlingoPic0.jpg"));
+            Assert.Same(Get<PictureBox>(form, "PB_Default0").Image, Get<PictureBox>(form, "PB_CherubbeatsDevil").Image);
             Assert.False(File.Exists("MiniSlingoPic2.jpg"));
             Assert.Same(Get<PictureBox>(form, "PB_Default2").Image, Get<PictureBox>(form, "PB_GamePics2").Image);
             Assert.NotSame(Get<PictureBox>(form, "PB_Default1").Image, Get<PictureBox>(form, "PB_GamePics1").Image);

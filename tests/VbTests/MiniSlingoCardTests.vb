@@ -237,7 +237,10 @@ Public Class MiniSlingoCardTests
         DoubleClick(form.PB_GamePics3, DialogResult.Yes)
         Assert.False(File.Exists("MiniSlingoPic3.jpg"))
         Assert.Same(form.PB_Default3.Image, form.PB_GamePics3.Image)
-        Answer(AddressOf form.MI_ChangeBigPic.PerformClick, DialogResult.No, Path.GetFullPath("pic.png"))
+        ' Another program has the chosen file open for reading.
+        Using viewer As New FileStream("pic.png", FileMode.Open, FileAccess.Read, FileShare.Read)
+            Answer(AddressOf form.MI_ChangeBigPic.PerformClick, DialogResult.No, Path.GetFullPath("pic.png"))
+        End Using
         Assert.True(File.Exists("MiniSlingoPic0.jpg"))
         Assert.NotSame(form.PB_Default0.Image, form.PB_CherubbeatsDevil.Image)
         form.MI_LargeCherub.PerformClick()
@@ -264,12 +267,19 @@ Public Class MiniSlingoCardTests
         NewWorld()
         File.WriteAllText("MiniSlingoCard.hsf", String.Join(vbLf, {"", "Always On Top = True", "Devil Animation = False", "Size = Small", "Play Sound 1 = False", "Wav 2 = boing.wav", ""}))
         Using picture As New Bitmap(4, 4)
+            picture.Save("MiniSlingoPic0.jpg", Imaging.ImageFormat.Jpeg)
             picture.Save("MiniSlingoPic1.jpg", Imaging.ImageFormat.Jpeg)
         End Using
         File.WriteAllText("MiniSlingoPic2.jpg", "not a picture")
         Dim form As New MiniSlingoCard.Form1()
-        Assert.Equal({"The custom picture for the Cherub Is invalid" & vbCrLf & "Using default image instead" & vbCrLf & vbCrLf & "Would you like to delete the file?"},
-                     Answer(AddressOf form.Show, DialogResult.Yes))
+        ' Another program holds picture 0 locked and has picture 1 open for reading.
+        Using locker As New FileStream("MiniSlingoPic0.jpg", FileMode.Open, FileAccess.Read, FileShare.None),
+              viewer As New FileStream("MiniSlingoPic1.jpg", FileMode.Open, FileAccess.Read, FileShare.Read)
+            Assert.Equal({"Large Cherub", "Cherub"}.Select(Function(name) "The custom picture for the " & name & " Is invalid" & vbCrLf & "Using default image instead" & vbCrLf & vbCrLf & "Would you like to delete the file?"),
+                         Answer(AddressOf form.Show, DialogResult.No, DialogResult.Yes))
+        End Using
+        Assert.True(File.Exists("MiniSlingoPic0.jpg"))
+        Assert.Same(form.PB_Default0.Image, form.PB_CherubbeatsDevil.Image)
         Assert.False(File.Exists("MiniSlingoPic2.jpg"))
         Assert.Same(form.PB_Default2.Image, form.PB_GamePics2.Image)
         Assert.NotSame(form.PB_Default1.Image, form.PB_GamePics1.Image)
