@@ -37,13 +37,17 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(DefaultPath & "\SlingoPic" & CP.ToString & ".jpg") = True Then
                 Try
-                    Fs = New FileStream(DefaultPath & "\SlingoPic" & CP.ToString & ".jpg", FileMode.Open)
-                    ImageA = Image.FromStream(Fs)
+                    Fs = New FileStream(DefaultPath & "\SlingoPic" & CP.ToString & ".jpg", FileMode.Open, FileAccess.Read)
+                    ' A copy is kept: an image read from a stream needs that stream open while it is used.
+                    Using SavedImage As Image = Image.FromStream(Fs)
+                        ImageA = New Bitmap(SavedImage)
+                    End Using
                     Fs.Close()
                     GamePics(CP).Image = ImageA
                     GamePics(CP).SizeMode = PictureBoxSizeMode.StretchImage
                 Catch e1
-                    Fs.Close()
+                    ' Fs is still Nothing if no picture file has been opened yet.
+                    If Fs IsNot Nothing Then Fs.Close()
                     MyMSG = "The custom picture for the " & InvalidPic(CP) & " Is invalid" & vbCrLf & _
                             "Using default image instead" & vbCrLf & vbCrLf & _
                             "Would you like to delete the file?"

@@ -237,16 +237,20 @@ Partial Public Class Form1
                 If ofd.ShowDialog() = Windows.Forms.DialogResult.OK And ofd.FileName.Length > 0 Then
                     Dim fs As FileStream = Nothing
                     Try
-                        fs = New FileStream(ofd.FileName, FileMode.Open)
+                        fs = New FileStream(ofd.FileName, FileMode.Open, FileAccess.Read)
                         Dim thisImage As Image
                         thisImage = Image.FromStream(fs)
-                        ' Saves a JPEG copy under SlingoPic plus the index, then loads the shown
-                        ' image back from that copy, so the display matches what is stored.
+                        ' Saves a JPEG copy under SlingoPic plus the index, then shows a copy of
+                        ' the image loaded back from it, so the display matches what is stored
+                        ' and needs no open stream.
                         thisImage.Save(Path.Combine(DefaultPath, "SlingoPic" & indx.ToString & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                         fs.Close()
+                        thisImage.Dispose()
 
                         fs = New FileStream(DefaultPath & "\SlingoPic" & indx.ToString & ".jpg", FileMode.Open)
-                        thisImage = Image.FromStream(fs)
+                        Using savedImage As Image = Image.FromStream(fs)
+                            thisImage = New Bitmap(savedImage)
+                        End Using
                         fs.Close()
 
                         GamePics(indx).Image = thisImage
@@ -283,13 +287,18 @@ Partial Public Class Form1
                 If ofd.ShowDialog() = Windows.Forms.DialogResult.OK And ofd.FileName.Length > 0 Then
                     Dim fs As FileStream = Nothing
                     Try
-                        fs = New FileStream(ofd.FileName, FileMode.Open)
+                        fs = New FileStream(ofd.FileName, FileMode.Open, FileAccess.Read)
                         Dim thisImage As Image
                         thisImage = Image.FromStream(fs)
                         thisImage.Save(Path.Combine(DefaultPath, "SlingoPic0.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                         fs.Close()
+                        thisImage.Dispose()
+                        ' A copy of the saved picture is shown: an image read from a stream needs
+                        ' that stream open.
                         fs = New FileStream(DefaultPath & "\SlingoPic0.jpg", FileMode.Open)
-                        thisImage = Image.FromStream(fs)
+                        Using savedImage As Image = Image.FromStream(fs)
+                            thisImage = New Bitmap(savedImage)
+                        End Using
                         fs.Close()
                         GamePics(0).Image = thisImage
                         GamePics(0).SizeMode = PictureBoxSizeMode.StretchImage
