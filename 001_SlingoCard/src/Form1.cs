@@ -3245,7 +3245,7 @@ namespace SlingoCard {
             }
             int Return_Value = 0;
             try {
-                Return_Value = PlaySound(ref fileFullPath, 0, 131073);
+                Return_Value = PlaySound(ref fileFullPath, 0, SND_ASYNC | SND_FILENAME);
             } catch {
             }
             return Return_Value != 0;
@@ -3282,7 +3282,7 @@ namespace SlingoCard {
         }
 
         private void FindFile_Click(object sender, EventArgs e) {
-            int SoundNumber = CInt(Mid(((Button)sender).Name, WM_GETTEXT));
+            int SoundNumber = CInt(Mid(((Button)sender).Name, 13));
             OpenFileDialog ImageFile = new OpenFileDialog();
             if (InStr(TB_Sounds[SoundNumber].Text, "\\") == 0) {
                 ImageFile.FileName = DefaultPath + "\\" + TB_Sounds[SoundNumber].Text;

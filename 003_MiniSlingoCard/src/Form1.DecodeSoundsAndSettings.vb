@@ -351,7 +351,7 @@ Partial Public Class Form1
     End If
     Dim Return_Value As Integer = 0
     Try
-      Return_Value = PlaySound(fileFullPath, 0, 131073)
+      Return_Value = PlaySound(fileFullPath, 0, SND_ASYNC Or SND_FILENAME)
     Catch
 
     End Try
@@ -392,7 +392,7 @@ Partial Public Class Form1
 
   End Sub
   Private Sub FindFile_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-    Dim SoundNumber As Integer = CInt(Mid(CType(sender, Button).Name, WM_GETTEXT))
+    Dim SoundNumber As Integer = CInt(Mid(CType(sender, Button).Name, 13))
     Dim ImageFile As New OpenFileDialog
     If InStr(TB_Sounds(SoundNumber).Text, "\") = 0 Then
       ImageFile.FileName = DefaultPath & "\" & TB_Sounds(SoundNumber).Text

@@ -30,7 +30,7 @@ Partial Public Class Form1
         '  calls the API function PlaySound
         '------------------------------------------
         Try
-            ReturnVal = PlaySound(fileFullPath, 0, &H20001)
+            ReturnVal = PlaySound(fileFullPath, 0, SND_ASYNC Or SND_FILENAME)
         Catch
             ' could be thrown if filename or filepath were invalid
         End Try
@@ -74,9 +74,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub FindFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Mid from position 13 (the value of WM_GETTEXT) takes the rest of the control's name,
-        ' which must convert with CInt to an index into TB_Sounds.
-        Dim cnt As Integer = CInt(Mid(CType(sender, Control).Name, WM_GETTEXT))
+        ' Mid from position 13 takes the rest of the control's name, which must convert with CInt
+        ' to an index into TB_Sounds.
+        Dim cnt As Integer = CInt(Mid(CType(sender, Control).Name, 13))
         Dim getfile As New OpenFileDialog()
         If InStr(TB_Sounds(cnt).Text, "\") = 0 Then
             getfile.FileName = DefaultPath & "\" & TB_Sounds(cnt).Text
