@@ -369,15 +369,15 @@ namespace SlingoCard {
         public static int SuperJoker = 0;
         public static int CherubNumber = 0;
         public static int DevilPoints = 0;
-        #region signore
+        #region Shortcut buttons
 
-        private DateTime a;
-        private DateTime b;
-        private DateTime c;
-        private DateTime d;
-        private DateTime f;
-        private DateTime g;
-        #endregion signore
+        private DateTime StartTime;
+        private DateTime EndTime;
+        private DateTime StartTime1;
+        private DateTime EndTime1;
+        private DateTime StartTime2;
+        private DateTime EndTime2;
+        #endregion Shortcut buttons
 
         /// <summary>
         /// Windows Forms needs a single-threaded apartment on the UI thread for COM-based features
@@ -2332,13 +2332,13 @@ namespace SlingoCard {
         private void Button_WTG_Click(object sender, EventArgs e) {
             Button_WTG.Enabled = false;
             if (DapiIsButtonActive((short)tButtons.SoundButton)) {
-                a = DateTime.Now;
+                StartTime = DateTime.Now;
                 DapiSpeak("WTG ´", 5000);
-                b = DateTime.Now;
-                TimeSpan timeSpan = b.Subtract(a);
+                EndTime = DateTime.Now;
+                TimeSpan timeSpan = EndTime.Subtract(StartTime);
                 while (timeSpan.TotalMilliseconds < 300) {
-                    b = DateTime.Now;
-                    timeSpan = b.Subtract(a);
+                    EndTime = DateTime.Now;
+                    timeSpan = EndTime.Subtract(StartTime);
                 }
             }
             Button_WTG.Enabled = true;
@@ -2347,13 +2347,13 @@ namespace SlingoCard {
         private void Button_GoodLuck_Click(object sender, EventArgs e) {
             Button_GoodLuck.Enabled = false;
             if (DapiIsButtonActive((short)tButtons.SoundButton)) {
-                c = DateTime.Now;
+                StartTime1 = DateTime.Now;
                 DapiSpeak("Good Luck Everyone ´", 5000);
-                d = DateTime.Now;
-                TimeSpan timeSpan = d.Subtract(c);
+                EndTime1 = DateTime.Now;
+                TimeSpan timeSpan = EndTime1.Subtract(StartTime1);
                 while (timeSpan.TotalMilliseconds < 300) {
-                    d = DateTime.Now;
-                    timeSpan = d.Subtract(c);
+                    EndTime1 = DateTime.Now;
+                    timeSpan = EndTime1.Subtract(StartTime1);
                 }
             }
             Button_GoodLuck.Enabled = true;
@@ -2362,7 +2362,7 @@ namespace SlingoCard {
         private void Button_TY4Hosting_Click(object sender, EventArgs e) {
             Button_TY4Hosting.Enabled = false;
             if (_TB_HostName.Text != "") {
-                f = DateTime.Now;
+                StartTime2 = DateTime.Now;
                 // Spoken naming the host with the sound button active, otherwise ESPed to the host.
                 if (DapiIsButtonActive((short)tButtons.SoundButton)) {
                     DapiSpeak("Thank you for hosting " + _TB_HostName.Text + "·", 5000);
@@ -2370,11 +2370,11 @@ namespace SlingoCard {
                     string Avatar = _TB_HostName.Text;
                     DapiESP(ref Avatar, "Thank you for hosting ·", 5000);
                 }
-                g = DateTime.Now;
-                TimeSpan timeSpan = g.Subtract(f);
+                EndTime2 = DateTime.Now;
+                TimeSpan timeSpan = EndTime2.Subtract(StartTime2);
                 while (timeSpan.TotalMilliseconds < 300) {
-                    g = DateTime.Now;
-                    timeSpan = g.Subtract(f);
+                    EndTime2 = DateTime.Now;
+                    timeSpan = EndTime2.Subtract(StartTime2);
                 }
             } else {
                 MessageBox.Show("Error, No Host Name");
