@@ -2502,19 +2502,13 @@ namespace SlingoCard {
                 int LabelNumber = CInt(Mid(((Control)sender).Name, 10));
                 int SlingoBonus;
                 int SpinValue;
-                string PointsShow;
-                string SlingoGrid;
-                TextBox aTextBox;
                 PutPoints = CInt(_TB_Points.Text);
                 // Only a default (white) or jackpot (dark gray) cell can be marked.
                 if (CardGrid[LabelNumber].BackColor.Equals(_Label_Default.BackColor) || CardGrid[LabelNumber].BackColor.Equals(Color.DarkGray)) {
                     if (CardGrid[LabelNumber].Text == "") {
                     } else if (SuperJoker > 0) {
-                        aTextBox = _TB_HostName;
-                        PointsShow = aTextBox.Text;
-                        SlingoGrid = "SlingoGrid:" + LabelNumber.ToString();
-                        DapiESP(ref PointsShow, SlingoGrid, 5000);
-                        aTextBox.Text = PointsShow;
+                        string Avatar = _TB_HostName.Text;
+                        DapiESP(ref Avatar, "SlingoGrid:" + LabelNumber.ToString(), 5000);
                         PutPoints += 200;
                         TMP = CountSlingos();
                         if (CardGrid[LabelNumber].BackColor.Equals(Color.DarkGray)) {
@@ -2563,11 +2557,8 @@ namespace SlingoCard {
                                 LabelSpins[SpinValue].BackColor = _Label_Used.BackColor;
                                 LabelSpins[SpinValue].BringToFront();
 
-                                aTextBox = _TB_HostName;
-                                PointsShow = aTextBox.Text;
-                                SlingoGrid = "SlingoGrid:" + LabelNumber.ToString();
-                                DapiESP(ref PointsShow, SlingoGrid, 5000);
-                                aTextBox.Text = PointsShow;
+                                string Avatar = _TB_HostName.Text;
+                                DapiESP(ref Avatar, "SlingoGrid:" + LabelNumber.ToString(), 5000);
                                 PutPoints += 200;
                                 SlingoBonus = CountSlingos() - TMP;
                                 if (SlingoBonus > 0) {

@@ -5,7 +5,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
     Public TB_Sounds(6) As TextBox
     Public JackpotCode As String
-    Private d As Date
 
     Private Declare Function DapiGetText Lib "vzdapiold.dll" (ByVal Buffer As String, ByVal length As Integer, ByVal Timeout As Integer) As String
     Private Declare Function DapiESP Lib "vzdapiold.dll" (ByVal Avatar As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal txt As String, ByVal Timeout As Integer) As Boolean
@@ -27,20 +26,13 @@ Partial Public Class Form1
             Dim FullCardBonus As Integer
             Dim SlingoBonus As Integer
             Dim SpinValue As Integer
-            Dim PointsShow As String
-            Dim SlingoGrid As String
-            Dim aTextBox As TextBox
             PutPoints = CInt(TB_Points.Text)
             If CardGrid(LabelNumber).BackColor.Equals(Label_Default.BackColor) = False AndAlso CardGrid(LabelNumber).BackColor.Equals(Color.DarkGray) = False Then
                 GoTo AllSpinned
             End If
             If CardGrid(LabelNumber).Text = "" Then
             ElseIf SuperJoker > 0 Then
-                aTextBox = TB_HostName
-                PointsShow = aTextBox.Text
-                SlingoGrid = "SlingoGrid:" + LabelNumber.ToString
-                DapiESP(PointsShow, SlingoGrid, 5000)
-                aTextBox.Text = PointsShow
+                DapiESP(TB_HostName.Text, "SlingoGrid:" + LabelNumber.ToString, 5000)
                 PutPoints += 200
                 TMP = CountSlingos()
                 If CardGrid(LabelNumber).BackColor.Equals(Color.DarkGray) Then
@@ -88,11 +80,7 @@ Partial Public Class Form1
                         LabelSpins(SpinValue).BackColor = Label_Used.BackColor
                         LabelSpins(SpinValue).BringToFront()
 
-                        aTextBox = TB_HostName
-                        PointsShow = aTextBox.Text
-                        SlingoGrid = "SlingoGrid:" + LabelNumber.ToString
-                        DapiESP(PointsShow, SlingoGrid, 5000)
-                        aTextBox.Text = PointsShow
+                        DapiESP(TB_HostName.Text, "SlingoGrid:" + LabelNumber.ToString, 5000)
                         PutPoints += 200
                         SlingoBonus = CountSlingos() - TMP
                         If SlingoBonus > 0 Then
