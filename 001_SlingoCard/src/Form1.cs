@@ -2498,7 +2498,7 @@ namespace SlingoCard {
                 LabelClicked = true;
 
                 int PutPoints;
-                int TMP;
+                int SlingosBefore;
                 int LabelNumber = CInt(Mid(((Control)sender).Name, 10));
                 int SlingoBonus;
                 int SpinValue;
@@ -2510,7 +2510,7 @@ namespace SlingoCard {
                         string Avatar = _TB_HostName.Text;
                         DapiESP(ref Avatar, "SlingoGrid:" + LabelNumber.ToString(), 5000);
                         PutPoints += 200;
-                        TMP = CountSlingos();
+                        SlingosBefore = CountSlingos();
                         if (CardGrid[LabelNumber].BackColor.Equals(Color.DarkGray)) {
                             CardGrid[LabelNumber].ForeColor = _Label_Default.BackColor;
                             CardGrid[LabelNumber].BackColor = Color.Blue;
@@ -2522,14 +2522,14 @@ namespace SlingoCard {
                         LabelSpins[SuperJoker].BackColor = _Label_Used.BackColor;
                         LabelSpins[SuperJoker].BringToFront();
                         SuperJoker = 0;
-                        SlingoBonus = CountSlingos() - TMP;
+                        SlingoBonus = CountSlingos() - SlingosBefore;
                         if (SlingoBonus > 0) {
                             if (MI_PlaySounds.Checked & _CB_SlingoSound.Checked) {
                                 PlayWav(TB_Sounds[6].Text);
                             }
                         }
                         PutPoints += SlingoBonus * 1000;
-                        PutPoints += AddFullCard(SlingoBonus + TMP);
+                        PutPoints += AddFullCard(SlingoBonus + SlingosBefore);
                         _TB_Points.Text = PutPoints.ToString();
                     } else {
                         if (LabelNumber < 6) {
@@ -2545,7 +2545,7 @@ namespace SlingoCard {
                         }
                         if (LabelSpins[SpinValue].BackColor.Equals(_Label_Default.BackColor) == true) {
                             if (CardGrid[LabelNumber].Text == LabelSpins[SpinValue].Text | LabelSpins[SpinValue].Text == "J") {
-                                TMP = CountSlingos();
+                                SlingosBefore = CountSlingos();
                                 if (CardGrid[LabelNumber].BackColor.Equals(Color.DarkGray)) {
                                     CardGrid[LabelNumber].ForeColor = _Label_Default.BackColor;
                                     CardGrid[LabelNumber].BackColor = Color.Blue;
@@ -2560,13 +2560,13 @@ namespace SlingoCard {
                                 string Avatar = _TB_HostName.Text;
                                 DapiESP(ref Avatar, "SlingoGrid:" + LabelNumber.ToString(), 5000);
                                 PutPoints += 200;
-                                SlingoBonus = CountSlingos() - TMP;
+                                SlingoBonus = CountSlingos() - SlingosBefore;
                                 if (SlingoBonus > 0) {
                                     if (MI_PlaySounds.Checked & _CB_SlingoSound.Checked) {
                                         PlayWav(TB_Sounds[6].Text);
                                     }
                                 }
-                                PutPoints += AddFullCard(SlingoBonus + TMP);
+                                PutPoints += AddFullCard(SlingoBonus + SlingosBefore);
                                 PutPoints += SlingoBonus * 1000;
                                 _TB_Points.Text = PutPoints.ToString();
                             }
@@ -2578,40 +2578,40 @@ namespace SlingoCard {
         }
 
         private void Button_Register_Click(object sender, EventArgs e) {
-            int busy;
+            int SearchBegin;
             this.Enabled = false;
             _RichTextBox1.Clear();
             string Buffer = new string('\0', 32678);
             _RichTextBox1.Text = DapiGetText(ref Buffer, Buffer.Length, 5000);
-            busy = 0;
-            int empty = 1;
+            SearchBegin = 0;
+            int FoundAt = 1;
             int EndHostHeader;
             int HostHeaderLength = 25;
             // Take the host's latest card line of either form.
-            while (empty > 0) {
-                empty = InStr(busy + 1, _RichTextBox1.Text, ": Todays Slingo Card is |");
-                if (empty > 0) busy = empty;
+            while (FoundAt > 0) {
+                FoundAt = InStr(SearchBegin + 1, _RichTextBox1.Text, ": Todays Slingo Card is |");
+                if (FoundAt > 0) SearchBegin = FoundAt;
             }
-            empty = 1;
-            while (empty > 0) {
-                empty = InStr(busy + 1, _RichTextBox1.Text, ": The Slingo Card for Today is |");
-                if (empty > 0) {
-                    busy = empty;
+            FoundAt = 1;
+            while (FoundAt > 0) {
+                FoundAt = InStr(SearchBegin + 1, _RichTextBox1.Text, ": The Slingo Card for Today is |");
+                if (FoundAt > 0) {
+                    SearchBegin = FoundAt;
                     HostHeaderLength = 32;
                 }
             }
-            if (busy > 0) {
-                empty = InStr(busy + HostHeaderLength, _RichTextBox1.Text, "|");
-                if ((empty - busy) == (HostHeaderLength + 25)) {
-                    EndHostHeader = InStrRev(_RichTextBox1.Text, "\n", busy);
-                    _TB_HostName.Text = Mid(_RichTextBox1.Text, EndHostHeader + 1, busy - EndHostHeader - 1);
+            if (SearchBegin > 0) {
+                FoundAt = InStr(SearchBegin + HostHeaderLength, _RichTextBox1.Text, "|");
+                if ((FoundAt - SearchBegin) == (HostHeaderLength + 25)) {
+                    EndHostHeader = InStrRev(_RichTextBox1.Text, "\n", SearchBegin);
+                    _TB_HostName.Text = Mid(_RichTextBox1.Text, EndHostHeader + 1, SearchBegin - EndHostHeader - 1);
                     string Avatar = _TB_HostName.Text;
                     string txt;
                     if (HostHeaderLength == 25) {
-                        ShowCard(Mid(_RichTextBox1.Text, busy + HostHeaderLength, empty - busy - HostHeaderLength));
+                        ShowCard(Mid(_RichTextBox1.Text, SearchBegin + HostHeaderLength, FoundAt - SearchBegin - HostHeaderLength));
                         txt = "** Slingo Initialized **";
                     } else {
-                        ShowCardNew(Mid(_RichTextBox1.Text, busy + HostHeaderLength, empty - busy - HostHeaderLength));
+                        ShowCardNew(Mid(_RichTextBox1.Text, SearchBegin + HostHeaderLength, FoundAt - SearchBegin - HostHeaderLength));
                         txt = "** Slingo Card Initialized **";
                     }
                     DapiESP(ref Avatar, txt, 5000);
@@ -2740,7 +2740,7 @@ namespace SlingoCard {
 
         private void WorkOutSpins(string SpinCode, string OldCode) {
             int sh1, sh2, sh3, sh4;
-            int sh5;
+            int Points;
             int PseudoFreeSpin;
             string Avatar = _TB_HostName.Text;
             string txt;
@@ -2750,7 +2750,7 @@ namespace SlingoCard {
             sh4 = InStr(sh3 + 1, SpinCode, "|");
             PseudoFreeSpin = CInt(Mid(SpinCode, sh2 + 1, sh3 - sh2 - 1));
             RoundNumber = CInt(Mid(SpinCode, sh3 + 1, sh4 - sh3 - 1));
-            sh5 = CInt(Mid(SpinCode, sh4 + 1));
+            Points = CInt(Mid(SpinCode, sh4 + 1));
             if (RoundNumber < 17) {
                 txt = "Slingo|Spin Taken";
             } else if (RoundNumber + PseudoFreeSpin > 20) {
@@ -2763,7 +2763,7 @@ namespace SlingoCard {
                     PseudoFreeSpin -= 1;
                 } else {
                     txt = "Slingo|Paid For Round";
-                    sh5 = sh5 - RoundPaid(RoundNumber);
+                    Points = Points - RoundPaid(RoundNumber);
                 }
             } else if (PseudoFreeSpin > 0) {
                 if (MessageBox.Show("You Currently have " + PseudoFreeSpin.ToString() + " FreeSpins" + "\r\n" +
@@ -2772,16 +2772,16 @@ namespace SlingoCard {
                     PseudoFreeSpin -= 1;
                 } else {
                     txt = "Slingo|Paid For Round";
-                    sh5 = sh5 - RoundPaid(RoundNumber);
+                    Points = Points - RoundPaid(RoundNumber);
                 }
             } else {
                 txt = "Slingo|Paid For Round";
-                sh5 = sh5 - RoundPaid(RoundNumber);
+                Points = Points - RoundPaid(RoundNumber);
             }
             DapiESP(ref Avatar, txt, 5000);
             SetFilled(Mid(SpinCode, sh1 + 1, sh2 - sh1 - 1));
             _TB_FreeSpins.Text = PseudoFreeSpin.ToString();
-            _TB_Points.Text = sh5.ToString();
+            _TB_Points.Text = Points.ToString();
             if (OldCode == "") {
                 DecodeSpins(Mid(SpinCode, 1, 6));
             } else {
@@ -3274,17 +3274,17 @@ namespace SlingoCard {
 
         private void FindFile_Click(object sender, EventArgs e) {
             int SoundNumber = CInt(Mid(((Button)sender).Name, 13));
-            OpenFileDialog ImageFile = new OpenFileDialog();
+            OpenFileDialog SoundFile = new OpenFileDialog();
             if (InStr(TB_Sounds[SoundNumber].Text, "\\") == 0) {
-                ImageFile.FileName = DefaultPath + "\\" + TB_Sounds[SoundNumber].Text;
+                SoundFile.FileName = DefaultPath + "\\" + TB_Sounds[SoundNumber].Text;
             } else {
-                ImageFile.FileName = TB_Sounds[SoundNumber].Text;
+                SoundFile.FileName = TB_Sounds[SoundNumber].Text;
             }
 
-            ImageFile.DefaultExt = "*.wav";
-            ImageFile.Filter = "Wav Files|*.wav";
-            if ((ImageFile.ShowDialog() == DialogResult.OK) & ImageFile.FileName.Length > 0) {
-                TB_Sounds[SoundNumber].Text = ImageFile.FileName;
+            SoundFile.DefaultExt = "*.wav";
+            SoundFile.Filter = "Wav Files|*.wav";
+            if ((SoundFile.ShowDialog() == DialogResult.OK) & SoundFile.FileName.Length > 0) {
+                TB_Sounds[SoundNumber].Text = SoundFile.FileName;
                 PlayWav(TB_Sounds[SoundNumber].Text);
             }
         }

@@ -393,17 +393,17 @@ Partial Public Class Form1
   End Sub
   Private Sub FindFile_Click(ByVal sender As Object, ByVal e As System.EventArgs)
     Dim SoundNumber As Integer = CInt(Mid(CType(sender, Button).Name, 13))
-    Dim ImageFile As New OpenFileDialog
+    Dim SoundFile As New OpenFileDialog
     If InStr(TB_Sounds(SoundNumber).Text, "\") = 0 Then
-      ImageFile.FileName = DefaultPath & "\" & TB_Sounds(SoundNumber).Text
+      SoundFile.FileName = DefaultPath & "\" & TB_Sounds(SoundNumber).Text
     Else
-      ImageFile.FileName = TB_Sounds(SoundNumber).Text
+      SoundFile.FileName = TB_Sounds(SoundNumber).Text
     End If
 
-    ImageFile.DefaultExt = "*.wav"
-    ImageFile.Filter = "Wav Files|*.wav"
-    If (ImageFile.ShowDialog = DialogResult.OK) And ImageFile.FileName.Length > 0 Then
-      TB_Sounds(SoundNumber).Text = ImageFile.FileName
+    SoundFile.DefaultExt = "*.wav"
+    SoundFile.Filter = "Wav Files|*.wav"
+    If (SoundFile.ShowDialog = DialogResult.OK) And SoundFile.FileName.Length > 0 Then
+      TB_Sounds(SoundNumber).Text = SoundFile.FileName
       PlayWav(TB_Sounds(SoundNumber).Text)
     End If
 

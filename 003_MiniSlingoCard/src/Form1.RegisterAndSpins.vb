@@ -21,7 +21,7 @@ Partial Public Class Form1
             LabelClicked = True
 
             Dim PutPoints As Integer
-            Dim TMP As Integer
+            Dim SlingosBefore As Integer
             Dim LabelNumber As Integer = CInt(Mid(CType(sender, Control).Name, 10))
             Dim FullCardBonus As Integer
             Dim SlingoBonus As Integer
@@ -34,7 +34,7 @@ Partial Public Class Form1
             ElseIf SuperJoker > 0 Then
                 DapiESP(TB_HostName.Text, "SlingoGrid:" + LabelNumber.ToString, 5000)
                 PutPoints += 200
-                TMP = CountSlingos()
+                SlingosBefore = CountSlingos()
                 If CardGrid(LabelNumber).BackColor.Equals(Color.DarkGray) Then
                     CardGrid(LabelNumber).ForeColor = Label_Default.BackColor
                     CardGrid(LabelNumber).BackColor = Color.Blue
@@ -46,14 +46,14 @@ Partial Public Class Form1
                 LabelSpins(SuperJoker).BackColor = Label_Used.BackColor
                 LabelSpins(SuperJoker).BringToFront()
                 SuperJoker = 0
-                SlingoBonus = CountSlingos() - TMP
+                SlingoBonus = CountSlingos() - SlingosBefore
                 If SlingoBonus > 0 Then
                     If (MI_PlaySounds.Checked And CB_SlingoSound.Checked) Then
                         PlayWav(TB_Sounds(6).Text)
                     End If
                 End If
                 PutPoints += SlingoBonus * 1000
-                PutPoints += AddFullCard(SlingoBonus + TMP)
+                PutPoints += AddFullCard(SlingoBonus + SlingosBefore)
                 TB_Points.Text = CStr(PutPoints)
             Else
                 If LabelNumber < 6 Then
@@ -68,7 +68,7 @@ Partial Public Class Form1
                 End If
                 If LabelSpins(SpinValue).BackColor.Equals(Label_Default.BackColor) = True Then
                     If CardGrid(LabelNumber).Text = LabelSpins(SpinValue).Text Or LabelSpins(SpinValue).Text = "J" Then
-                        TMP = CountSlingos()
+                        SlingosBefore = CountSlingos()
                         If CardGrid(LabelNumber).BackColor.Equals(Color.DarkGray) Then
                             CardGrid(LabelNumber).ForeColor = Label_Default.BackColor
                             CardGrid(LabelNumber).BackColor = Color.Blue
@@ -82,13 +82,13 @@ Partial Public Class Form1
 
                         DapiESP(TB_HostName.Text, "SlingoGrid:" + LabelNumber.ToString, 5000)
                         PutPoints += 200
-                        SlingoBonus = CountSlingos() - TMP
+                        SlingoBonus = CountSlingos() - SlingosBefore
                         If SlingoBonus > 0 Then
                             If (MI_PlaySounds.Checked And CB_SlingoSound.Checked) Then
                                 PlayWav(TB_Sounds(6).Text)
                             End If
                         End If
-                        PutPoints += AddFullCard(SlingoBonus + TMP)
+                        PutPoints += AddFullCard(SlingoBonus + SlingosBefore)
                         PutPoints += SlingoBonus * 1000
                         TB_Points.Text = CStr(PutPoints)
                     End If
@@ -101,36 +101,36 @@ AllSpinned:
 
 
     Private Sub Button_Register_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Register.Click
-        Dim busy As Integer
+        Dim SearchBegin As Integer
         Me.Enabled = False
         RichTextBox1.Clear()
         RichTextBox1.Text = DapiGetText(New String(Chr(0), 32678), Len(New String(Chr(0), 32678)), 5000)
-        busy = 0
-        Dim empty As Integer = 1
+        SearchBegin = 0
+        Dim FoundAt As Integer = 1
         Dim EndHostHeader As Integer
         Dim HostHeaderLength As Integer = 25
-        Do While empty > 0
-            empty = InStr(busy + 1, RichTextBox1.Text, ": Todays Slingo Card is |")
-            If empty > 0 Then busy = empty
+        Do While FoundAt > 0
+            FoundAt = InStr(SearchBegin + 1, RichTextBox1.Text, ": Todays Slingo Card is |")
+            If FoundAt > 0 Then SearchBegin = FoundAt
         Loop
-        empty = 1
-        Do While empty > 0
-            empty = InStr(busy + 1, RichTextBox1.Text, ": The Slingo Card for Today is |")
-            If empty > 0 Then
-                busy = empty
+        FoundAt = 1
+        Do While FoundAt > 0
+            FoundAt = InStr(SearchBegin + 1, RichTextBox1.Text, ": The Slingo Card for Today is |")
+            If FoundAt > 0 Then
+                SearchBegin = FoundAt
                 HostHeaderLength = 32
             End If
         Loop
-        If busy > 0 Then
-            empty = InStr(busy + HostHeaderLength, RichTextBox1.Text, "|")
-            If (empty - busy) = (HostHeaderLength + 25) Then
-                EndHostHeader = InStrRev(RichTextBox1.Text, vbLf, busy)
-                TB_HostName.Text = Mid(RichTextBox1.Text, EndHostHeader + 1, busy - EndHostHeader - 1)
+        If SearchBegin > 0 Then
+            FoundAt = InStr(SearchBegin + HostHeaderLength, RichTextBox1.Text, "|")
+            If (FoundAt - SearchBegin) = (HostHeaderLength + 25) Then
+                EndHostHeader = InStrRev(RichTextBox1.Text, vbLf, SearchBegin)
+                TB_HostName.Text = Mid(RichTextBox1.Text, EndHostHeader + 1, SearchBegin - EndHostHeader - 1)
                 If HostHeaderLength = 25 Then
-                    ShowCard(Mid(RichTextBox1.Text, busy + HostHeaderLength, empty - busy - HostHeaderLength))
+                    ShowCard(Mid(RichTextBox1.Text, SearchBegin + HostHeaderLength, FoundAt - SearchBegin - HostHeaderLength))
                     DapiESP(TB_HostName.Text, "** Slingo Initialized **", 5000)
                 Else
-                    ShowCardNew(Mid(RichTextBox1.Text, busy + HostHeaderLength, empty - busy - HostHeaderLength))
+                    ShowCardNew(Mid(RichTextBox1.Text, SearchBegin + HostHeaderLength, FoundAt - SearchBegin - HostHeaderLength))
                     DapiESP(TB_HostName.Text, "** Slingo Card Initialized **", 5000)
                 End If
                 Button_Register.Enabled = False
@@ -259,7 +259,7 @@ NoAction:
 
     Private Function WorkOutSpins(ByVal SpinCode As String, ByVal OldCode As String)
         Dim sh1, sh2, sh3, sh4 As Integer
-        Dim sh5 As Integer
+        Dim Points As Integer
         Dim PseudoFreeSpin As Integer
         sh1 = InStr(SpinCode, "|")
         sh2 = InStr(sh1 + 1, SpinCode, "|")
@@ -267,7 +267,7 @@ NoAction:
         sh4 = InStr(sh3 + 1, SpinCode, "|")
         PseudoFreeSpin = CInt(Mid(SpinCode, sh2 + 1, sh3 - sh2 - 1))
         RoundNumber = CInt(Mid(SpinCode, sh3 + 1, sh4 - sh3 - 1))
-        sh5 = CInt(Mid(SpinCode, sh4 + 1))
+        Points = CInt(Mid(SpinCode, sh4 + 1))
         If RoundNumber < 17 Then
             DapiESP(TB_HostName.Text, "Slingo|Spin Taken", 5000)
         ElseIf RoundNumber + PseudoFreeSpin > 20 Then
@@ -280,7 +280,7 @@ NoAction:
                 PseudoFreeSpin -= 1
             Else
                 DapiESP(TB_HostName.Text, "Slingo|Paid For Round", 5000)
-                sh5 = sh5 - RoundPaid(RoundNumber)
+                Points = Points - RoundPaid(RoundNumber)
             End If
         ElseIf PseudoFreeSpin > 0 Then
             If MsgBox("You Currently have " + PseudoFreeSpin.ToString + " FreeSpins" + vbCrLf + _
@@ -289,15 +289,15 @@ NoAction:
                 PseudoFreeSpin -= 1
             Else
                 DapiESP(TB_HostName.Text, "Slingo|Paid For Round", 5000)
-                sh5 = sh5 - RoundPaid(RoundNumber)
+                Points = Points - RoundPaid(RoundNumber)
             End If
         Else
             DapiESP(TB_HostName.Text, "Slingo|Paid For Round", 5000)
-            sh5 = sh5 - RoundPaid(RoundNumber)
+            Points = Points - RoundPaid(RoundNumber)
         End If
         SetFilled(Mid(SpinCode, sh1 + 1, sh2 - sh1 - 1))
         TB_FreeSpins.Text = CStr(PseudoFreeSpin)
-        TB_Points.Text = CStr(sh5)
+        TB_Points.Text = CStr(Points)
         If OldCode = "" Then
             DecodeSpins(Mid(SpinCode, 1, 6))
         Else

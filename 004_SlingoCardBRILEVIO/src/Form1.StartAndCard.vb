@@ -620,7 +620,7 @@ Partial Public Class Form1
     ''' name is the text between the start of that line and the marker.
     ''' </summary>
     Private Sub Button_Register_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Register.Click
-        Dim LenStr As Object
+        Dim Buffer As Object
         Dim RetVal1 As Integer
         Dim RetVal2 As Integer
         Dim RetVal3 As Integer
@@ -632,9 +632,9 @@ Partial Public Class Form1
         Me.Enabled = False
         RichTextBox1.Clear()
         ' DapiGetText is passed a 32678-character buffer of nulls along with its length.
-        LenStr = New String(ChrW(0), 32678)
+        Buffer = New String(ChrW(0), 32678)
 
-        RichTextBox1.Text = DapiGetText(LenStr, Len(LenStr), 5000)
+        RichTextBox1.Text = DapiGetText(Buffer, Len(Buffer), 5000)
 
         SearchBegin = 0
         RetVal1 = 1
