@@ -11,11 +11,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Button_Sound5 != null)) {
-				}
 				this._Button_Sound5 = value;
-				if ((this._Button_Sound5 != null)) {
-				}
 			}
 		}
 
@@ -24,11 +20,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Button_Sound3 != null)) {
-				}
 				this._Button_Sound3 = value;
-				if ((this._Button_Sound3 != null)) {
-				}
 			}
 		}
 
@@ -37,11 +29,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Button_Sound4 != null)) {
-				}
 				this._Button_Sound4 = value;
-				if ((this._Button_Sound4 != null)) {
-				}
 			}
 		}
 
@@ -50,11 +38,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Button_Test2 != null)) {
-				}
 				this._Button_Test2 = value;
-				if ((this._Button_Test2 != null)) {
-				}
 			}
 		}
 
@@ -63,11 +47,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Button_Test3 != null)) {
-				}
 				this._Button_Test3 = value;
-				if ((this._Button_Test3 != null)) {
-				}
 			}
 		}
 
@@ -76,11 +56,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Button_Test4 != null)) {
-				}
 				this._Button_Test4 = value;
-				if ((this._Button_Test4 != null)) {
-				}
 			}
 		}
 
@@ -89,11 +65,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Button_Test5 != null)) {
-				}
 				this._Button_Test5 = value;
-				if ((this._Button_Test5 != null)) {
-				}
 			}
 		}
 
@@ -102,11 +74,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Button_Test1 != null)) {
-				}
 				this._Button_Test1 = value;
-				if ((this._Button_Test1 != null)) {
-				}
 			}
 		}
 
@@ -115,11 +83,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Button_Test0 != null)) {
-				}
 				this._Button_Test0 = value;
-				if ((this._Button_Test0 != null)) {
-				}
 			}
 		}
 
@@ -128,11 +92,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._GB_PictureValues != null)) {
-				}
 				this._GB_PictureValues = value;
-				if ((this._GB_PictureValues != null)) {
-				}
 			}
 		}
 
@@ -156,11 +116,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._GB_FullSize != null)) {
-				}
 				this._GB_FullSize = value;
-				if ((this._GB_FullSize != null)) {
-				}
 			}
 		}
 
@@ -169,11 +125,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Label_Devil != null)) {
-				}
 				this._Label_Devil = value;
-				if ((this._Label_Devil != null)) {
-				}
 			}
 		}
 
@@ -182,11 +134,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Label_Cherub != null)) {
-				}
 				this._Label_Cherub = value;
-				if ((this._Label_Cherub != null)) {
-				}
 			}
 		}
 
@@ -195,11 +143,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Label_Super != null)) {
-				}
 				this._Label_Super = value;
-				if ((this._Label_Super != null)) {
-				}
 			}
 		}
 
@@ -208,11 +152,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_Default2 != null)) {
-				}
 				this._PB_Default2 = value;
-				if ((this._PB_Default2 != null)) {
-				}
 			}
 		}
 
@@ -221,11 +161,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_Default6 != null)) {
-				}
 				this._PB_Default6 = value;
-				if ((this._PB_Default6 != null)) {
-				}
 			}
 		}
 
@@ -234,11 +170,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_Default4 != null)) {
-				}
 				this._PB_Default4 = value;
-				if ((this._PB_Default4 != null)) {
-				}
 			}
 		}
 
@@ -247,11 +179,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Label_Joker != null)) {
-				}
 				this._Label_Joker = value;
-				if ((this._Label_Joker != null)) {
-				}
 			}
 		}
 
@@ -260,11 +188,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_Default3 != null)) {
-				}
 				this._PB_Default3 = value;
-				if ((this._PB_Default3 != null)) {
-				}
 			}
 		}
 
@@ -273,11 +197,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_Default5 != null)) {
-				}
 				this._PB_Default5 = value;
-				if ((this._PB_Default5 != null)) {
-				}
 			}
 		}
 
@@ -286,11 +206,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_Default0 != null)) {
-				}
 				this._PB_Default0 = value;
-				if ((this._PB_Default0 != null)) {
-				}
 			}
 		}
 
@@ -299,11 +215,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_Default1 != null)) {
-				}
 				this._PB_Default1 = value;
-				if ((this._PB_Default1 != null)) {
-				}
 			}
 		}
 
@@ -312,11 +224,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_GamePics1 != null)) {
-				}
 				this._PB_GamePics1 = value;
-				if ((this._PB_GamePics1 != null)) {
-				}
 			}
 		}
 
@@ -325,11 +233,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_GamePics5 != null)) {
-				}
 				this._PB_GamePics5 = value;
-				if ((this._PB_GamePics5 != null)) {
-				}
 			}
 		}
 
@@ -338,11 +242,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_GamePics2 != null)) {
-				}
 				this._PB_GamePics2 = value;
-				if ((this._PB_GamePics2 != null)) {
-				}
 			}
 		}
 
@@ -351,11 +251,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Label_Gold != null)) {
-				}
 				this._Label_Gold = value;
-				if ((this._Label_Gold != null)) {
-				}
 			}
 		}
 
@@ -364,11 +260,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_GamePics6 != null)) {
-				}
 				this._PB_GamePics6 = value;
-				if ((this._PB_GamePics6 != null)) {
-				}
 			}
 		}
 
@@ -377,11 +269,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_GamePics4 != null)) {
-				}
 				this._PB_GamePics4 = value;
-				if ((this._PB_GamePics4 != null)) {
-				}
 			}
 		}
 
@@ -390,11 +278,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._PB_GamePics3 != null)) {
-				}
 				this._PB_GamePics3 = value;
-				if ((this._PB_GamePics3 != null)) {
-				}
 			}
 		}
 
@@ -403,11 +287,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._CM_EditBigPic != null)) {
-				}
 				this._CM_EditBigPic = value;
-				if ((this._CM_EditBigPic != null)) {
-				}
 			}
 		}
 
@@ -461,11 +341,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._MenuItem5 != null)) {
-				}
 				this._MenuItem5 = value;
-				if ((this._MenuItem5 != null)) {
-				}
 			}
 		}
 
@@ -474,11 +350,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Button_Test6 != null)) {
-				}
 				this._Button_Test6 = value;
-				if ((this._Button_Test6 != null)) {
-				}
 			}
 		}
 
@@ -487,11 +359,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Label_Free != null)) {
-				}
 				this._Label_Free = value;
-				if ((this._Label_Free != null)) {
-				}
 			}
 		}
 
@@ -515,11 +383,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._CB_SlingoSound != null)) {
-				}
 				this._CB_SlingoSound = value;
-				if ((this._CB_SlingoSound != null)) {
-				}
 			}
 		}
 
@@ -528,11 +392,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._TB_SlingoSound != null)) {
-				}
 				this._TB_SlingoSound = value;
-				if ((this._TB_SlingoSound != null)) {
-				}
 			}
 		}
 
@@ -541,11 +401,7 @@ namespace MiniSlingoCardBRILEVIO
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if ((this._Button_Sound6 != null)) {
-				}
 				this._Button_Sound6 = value;
-				if ((this._Button_Sound6 != null)) {
-				}
 			}
 		}
 
