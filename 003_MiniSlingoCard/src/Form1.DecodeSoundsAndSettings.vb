@@ -217,13 +217,13 @@ Partial Public Class Form1
 
     If GoldCoins > 0 Then
       Dim Temp As Integer = CInt(TB_Points.Text)
-      Temp = CInt(Temp + (GoldCoins * 1000))
+      Temp = Temp + (GoldCoins * 1000)
       TB_Points.Text = CStr(Temp)
     End If
 
     If FreeSpins > 0 Then
       Dim Temp As Integer = CInt(TB_FreeSpins.Text)
-      Temp = CInt(Temp + FreeSpins)
+      Temp = Temp + FreeSpins
       TB_FreeSpins.Text = CStr(Temp)
     End If
 
@@ -231,11 +231,11 @@ Partial Public Class Form1
     If Jokers > 2 Then
       Dim Temp As Integer = CInt(TB_Points.Text)
       If Jokers = 3 Then
-        Temp = CInt(Temp + 1000)
+        Temp = Temp + 1000
       ElseIf Jokers = 4 Then
-        Temp = CInt(Temp + 2500)
+        Temp = Temp + 2500
       ElseIf Jokers = 5 Then
-        Temp = CInt(Temp + 10000)
+        Temp = Temp + 10000
       End If
       TB_Points.Text = CStr(Temp)
     End If
@@ -316,7 +316,7 @@ Partial Public Class Form1
     PictureSpins(CherubNumber).SizeMode = PB_GamePics2.SizeMode
     ToolTip1.SetToolTip(PictureSpins(CherubNumber), "Cherub")
     Dim Temp As Integer = CInt(TB_Points.Text)
-    Temp = CInt(Temp + DevilPoints)
+    Temp = Temp + DevilPoints
     TB_Points.Text = CStr(Temp)
   End Sub
 
