@@ -80,7 +80,7 @@ Public Class SlingoCardBRILEVIOTests
         Return Path.GetFullPath(name)
     End Function
 
-    ' ---- Jobs 1 and 2: start, register ----
+    ' ---- Start, register ----
 
     <Fact>
     Public Sub StartConnectsAndClosingDisconnects()
@@ -135,7 +135,7 @@ Public Class SlingoCardBRILEVIOTests
         Assert.Equal(Color.Blue, Cell(2).BackColor)
     End Sub
 
-    ' ---- Job 3: get spins ----
+    ' ---- Get spins ----
 
     <Fact>
     Public Sub GetSpinsShowsTheHostsLatestSpinsAndTakesThem()
@@ -249,7 +249,7 @@ Public Class SlingoCardBRILEVIOTests
         Assert.Equal(points.ToString(), form.TB_Points.Text)
     End Sub
 
-    ' ---- Job 4: mark a cell ----
+    ' ---- Mark a cell ----
 
     <Fact>
     Public Sub MarkingACellNeedsItsColumnsNumberOrAJoker()
@@ -303,7 +303,7 @@ Public Class SlingoCardBRILEVIOTests
         Assert.Equal((3200 + bonus).ToString(), form.TB_Points.Text)
     End Sub
 
-    ' ---- Job 5: devil and cherub ----
+    ' ---- Devil and cherub ----
 
     <Fact>
     Public Sub ACherubShowsAsADevilThenBringsThePointsBack()
@@ -321,7 +321,7 @@ Public Class SlingoCardBRILEVIOTests
         Assert.Equal("3000", form.TB_Points.Text)
     End Sub
 
-    ' ---- Job 6: shortcut buttons ----
+    ' ---- Shortcut buttons ----
 
     <Fact>
     Public Sub ShortcutsAreSpokenWhenButton10IsActive()
@@ -346,7 +346,7 @@ Public Class SlingoCardBRILEVIOTests
         Assert.EndsWith("Initialized **" & vbCrLf & "ESP to " & Host & ": Thank you for hosting ·" & vbCrLf, Read("chat.txt"))
     End Sub
 
-    ' ---- Job 7: file menu ----
+    ' ---- File menu ----
 
     <Fact>
     Public Sub ResetClearsTheCardAfterYesAndExitCloses()
@@ -371,7 +371,7 @@ Public Class SlingoCardBRILEVIOTests
         Assert.EndsWith("stop" & vbLf, Read("dapi.log"))
     End Sub
 
-    ' ---- Job 8: settings menu ----
+    ' ---- Settings menu ----
 
     <Fact>
     Public Sub SettingsMenuTogglesTakeEffectAndAreSaved()
@@ -411,7 +411,7 @@ Public Class SlingoCardBRILEVIOTests
         Assert.Equal("super.wav", form.TB_SuperSound.Text)
     End Sub
 
-    ' ---- Job 9: pictures ----
+    ' ---- Pictures ----
 
     <Fact>
     Public Sub HidingAndShowingPicturesSetsTheWidthAndIsSaved()
@@ -469,7 +469,7 @@ Public Class SlingoCardBRILEVIOTests
         Assert.Contains(form, Application.OpenForms.Cast(Of Form)())
     End Sub
 
-    ' ---- Jobs 10 and 11: settings file, ReName check box ----
+    ' ---- Settings file, ReName check box ----
 
     <Fact>
     Public Sub SettingsAndCustomPicturesAreReadAtStart()
