@@ -23,7 +23,6 @@ Partial Public Class Form1
             Dim PutPoints As Integer
             Dim SlingosBefore As Integer
             Dim LabelNumber As Integer = CInt(Mid(CType(sender, Control).Name, 10))
-            Dim FullCardBonus As Integer
             Dim SlingoBonus As Integer
             Dim SpinValue As Integer
             PutPoints = CInt(TB_Points.Text)
